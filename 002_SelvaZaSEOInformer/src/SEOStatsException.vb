@@ -1,0 +1,9 @@
+Imports Microsoft.VisualBasic
+
+''' <summary>
+''' Has no members and derives only from Object, so it cannot be thrown.
+''' </summary>
+Public Class SEOStatsException
+
+
+End Class
