@@ -25,6 +25,7 @@ Partial Class frmAbout
         Me.labelVersion = New System.Windows.Forms.Label
         Me.labelCopyright = New System.Windows.Forms.Label
         Me.linkWebSite = New System.Windows.Forms.LinkLabel
+        Me.linkPageAnalyzer = New System.Windows.Forms.LinkLabel
         Me.TableLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -37,15 +38,16 @@ Partial Class frmAbout
         Me.TableLayoutPanel1.Controls.Add(Me.labelVersion, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.labelCopyright, 0, 2)
         Me.TableLayoutPanel1.Controls.Add(Me.linkWebSite, 0, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.linkPageAnalyzer, 0, 4)
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(12, 82)
         Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
-        Me.TableLayoutPanel1.RowCount = 4
+        Me.TableLayoutPanel1.RowCount = 5
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 50.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(200, 70)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(200, 90)
         Me.TableLayoutPanel1.TabIndex = 0
         '
         'labelProductName
@@ -105,6 +107,19 @@ Partial Class frmAbout
         Me.linkWebSite.Text = "http://www.seo-informer.example"
         Me.linkWebSite.VisitedLinkColor = System.Drawing.Color.FromArgb(CType(CType(111, Byte), Integer), CType(CType(111, Byte), Integer), CType(CType(111, Byte), Integer))
         '
+        'linkPageAnalyzer
+        '
+        Me.linkPageAnalyzer.AutoSize = True
+        Me.linkPageAnalyzer.Font = Me.linkWebSite.Font
+        Me.linkPageAnalyzer.LinkColor = Me.linkWebSite.LinkColor
+        Me.linkPageAnalyzer.Location = New System.Drawing.Point(3, 70)
+        Me.linkPageAnalyzer.Name = "linkPageAnalyzer"
+        Me.linkPageAnalyzer.Padding = New System.Windows.Forms.Padding(4, 0, 0, 0)
+        Me.linkPageAnalyzer.Size = New System.Drawing.Size(155, 13)
+        Me.linkPageAnalyzer.TabIndex = 5
+        Me.linkPageAnalyzer.TabStop = True
+        Me.linkPageAnalyzer.Text = "Analyze a remote page"
+        '
         'frmAbout
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -126,4 +141,5 @@ Partial Class frmAbout
     Friend WithEvents labelVersion As System.Windows.Forms.Label
     Friend WithEvents labelCopyright As System.Windows.Forms.Label
     Friend WithEvents linkWebSite As System.Windows.Forms.LinkLabel
+    Friend WithEvents linkPageAnalyzer As System.Windows.Forms.LinkLabel
 End Class

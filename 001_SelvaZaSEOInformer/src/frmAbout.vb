@@ -3,6 +3,7 @@ Imports System.Windows.Forms
 Public Class frmAbout
 
     Public GoToWebSite As Boolean
+    Public showPageAnalyzer As Boolean
 
     ''' <summary>
     ''' Clicking anywhere on the borderless form closes it.
@@ -21,6 +22,12 @@ Public Class frmAbout
     Private Sub linkWebSite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles linkWebSite.Click
         ' The caller reads this flag after the form closes; this form never opens the site itself.
         GoToWebSite = True
+        Me.Close()
+    End Sub
+
+    Private Sub linkPageAnalyzer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles linkPageAnalyzer.Click
+        ' The caller reads this flag after the form closes and asks for the page to analyse.
+        showPageAnalyzer = True
         Me.Close()
     End Sub
 End Class

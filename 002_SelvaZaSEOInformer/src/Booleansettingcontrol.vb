@@ -48,7 +48,7 @@ Public Class BooleanSettingControl
     Private Sub comboValue_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboValue.SelectedIndexChanged
         If (_loading <> True) Then
 
-            Dim DefaultNode As System.Xml.XmlNode = SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
+            Dim DefaultNode As System.Xml.XmlNode = Globals.SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
             Dim recomendationValue As String = String.Empty
 
             If (Me.comboValue.SelectedIndex > -1) Then

@@ -276,7 +276,7 @@ Public Class MetaManagerControl
         If Not IsNothing(SelectedItem) Then
             Using frm As New frmSelectPageURL()
                 frm.Init(_projectFiles, _seoitems, SelectedItem.URL, "Re-assign Metadata")
-                If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
                     oldURL = frm.SelectedURL
                 End If
             End Using
@@ -349,7 +349,7 @@ Public Class MetaManagerControl
         If Not IsNothing(SelectedItem) Then
             Using frm As New frmSelectPageURL()
                 frm.Init(_projectFiles, _seoitems, SelectedItem.URL, "Copy Metadata")
-                If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
                     newURL = frm.SelectedURL
                 End If
             End Using

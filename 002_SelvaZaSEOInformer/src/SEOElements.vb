@@ -230,11 +230,11 @@ Public Class SEOElements
         addElement(New SEOElement("underlined_text_word_count", "Word Count", PagePropertyType.int, PagePropertyCategory.underLinedText, _
          "Defines the number of words within the context."))
 
-        addElement(New SEOElement("italicized_text_keyword_frequency", "Keyword Frequency", PagePropertyType.int, PagePropertyCategory.underLinedText, _
+        addElement(New SEOElement("italicized_text_keyword_frequency", "Keyword Frequency", PagePropertyType.int, PagePropertyCategory.italicizedText, _
          "Ratio of occurrences per total words in the context."))
-        addElement(New SEOElement("italicized_text_keyword_density", "Keyword Density", PagePropertyType.sing, PagePropertyCategory.underLinedText, _
+        addElement(New SEOElement("italicized_text_keyword_density", "Keyword Density", PagePropertyType.sing, PagePropertyCategory.italicizedText, _
          "Number of times your keyword appears in a specific section of your page."))
-        addElement(New SEOElement("italicized_text_word_count", "Word Count", PagePropertyType.int, PagePropertyCategory.underLinedText, _
+        addElement(New SEOElement("italicized_text_word_count", "Word Count", PagePropertyType.int, PagePropertyCategory.italicizedText, _
          "Defines the number of words within the context."))
         '-------------END-BOLD-------------
     End Sub

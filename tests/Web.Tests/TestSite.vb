@@ -13,7 +13,7 @@ Public Class TestSite
     Public Sub New(ByVal files As Dictionary(Of String, String))
         Dim here As String = Path.GetDirectoryName(GetType(TestSite).Assembly.Location)
         Directory.CreateDirectory(Path.Combine(Folder, "bin"))
-        For Each dll As String In Directory.GetFiles(here, "S*.dll")
+        For Each dll As String In Directory.GetFiles(here, "S*.dll").Where(Function(f) Not f.Contains(".Addin"))
             File.Copy(dll, Path.Combine(Folder, "bin", Path.GetFileName(dll)))
         Next
         For Each f As KeyValuePair(Of String, String) In files

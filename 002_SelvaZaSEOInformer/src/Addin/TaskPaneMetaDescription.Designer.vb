@@ -1,7 +1,6 @@
-Namespace Addin
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class TaskPaneMetaDescription
-    Inherits SelvaZa.SEOInformer.Addin.TaskPaneBase
+    Inherits SelvaZa.SEOInformer.TaskPaneBase
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -47,8 +46,8 @@ Partial Class TaskPaneMetaDescription
         Me.lblKWFRecommended = New System.Windows.Forms.Label()
         Me.lblKWPRecommended = New System.Windows.Forms.Label()
         Me.lblContentsSpacer = New System.Windows.Forms.Label()
-        Me.msgctrlAlert = New SelvaZa.SEOInformer.Addin.MessageControl()
-        Me.msgctrlNoSeoControl = New SelvaZa.SEOInformer.Addin.MessageControl()
+        Me.msgctrlAlert = New SelvaZa.SEOInformer.MessageControl()
+        Me.msgctrlNoSeoControl = New SelvaZa.SEOInformer.MessageControl()
         Me.lblAlertSpacer = New System.Windows.Forms.Label()
         Me.gboxContents.SuspendLayout()
         Me.pnlSpacer.SuspendLayout()
@@ -452,10 +451,10 @@ Partial Class TaskPaneMetaDescription
         Me.msgctrlAlert.ForeColor = System.Drawing.Color.Black
         Me.msgctrlAlert.GroupboxHeading = " Alert "
         Me.msgctrlAlert.Heading = "No Meta Description"
-        Me.msgctrlAlert.Image = SelvaZa.SEOInformer.Addin.MessageControl.Images.warning
+        Me.msgctrlAlert.Image = SelvaZa.SEOInformer.MessageControl.Images.warning
         Me.msgctrlAlert.LinkHelpText = "Learn More"
         Me.msgctrlAlert.LinkHelpTopic = "meta_description"
-        Me.msgctrlAlert.LinkType = SelvaZa.SEOInformer.Addin.MessageControl.HelpLinkType.learnMore
+        Me.msgctrlAlert.LinkType = SelvaZa.SEOInformer.MessageControl.HelpLinkType.learnMore
         Me.msgctrlAlert.Location = New System.Drawing.Point(9, 196)
         Me.msgctrlAlert.Margin = New System.Windows.Forms.Padding(0)
         Me.msgctrlAlert.Message = "In order to achieve top rankings with this page it is highly recommended that you create a meta description."
@@ -474,10 +473,10 @@ Partial Class TaskPaneMetaDescription
         Me.msgctrlNoSeoControl.ForeColor = System.Drawing.Color.Black
         Me.msgctrlNoSeoControl.GroupboxHeading = ""
         Me.msgctrlNoSeoControl.Heading = "Enable Meta Description Editing"
-        Me.msgctrlNoSeoControl.Image = SelvaZa.SEOInformer.Addin.MessageControl.Images.tip
+        Me.msgctrlNoSeoControl.Image = SelvaZa.SEOInformer.MessageControl.Images.tip
         Me.msgctrlNoSeoControl.LinkHelpText = "Learn More"
         Me.msgctrlNoSeoControl.LinkHelpTopic = "install_seo_control"
-        Me.msgctrlNoSeoControl.LinkType = SelvaZa.SEOInformer.Addin.MessageControl.HelpLinkType.learnMore
+        Me.msgctrlNoSeoControl.LinkType = SelvaZa.SEOInformer.MessageControl.HelpLinkType.learnMore
         Me.msgctrlNoSeoControl.Location = New System.Drawing.Point(9, 478)
         Me.msgctrlNoSeoControl.Margin = New System.Windows.Forms.Padding(0)
         Me.msgctrlNoSeoControl.Message = "Add an Seo Informer control to this page (or its associated Master Page) to enable editing from this window."
@@ -544,8 +543,8 @@ Partial Class TaskPaneMetaDescription
     Friend WithEvents lblKWFRecommended As System.Windows.Forms.Label
     Friend WithEvents lblKWPRecommended As System.Windows.Forms.Label
     Friend WithEvents lblContentsSpacer As System.Windows.Forms.Label
-    Friend WithEvents msgctrlAlert As SelvaZa.SEOInformer.Addin.MessageControl
-    Friend WithEvents msgctrlNoSeoControl As SelvaZa.SEOInformer.Addin.MessageControl
+    Friend WithEvents msgctrlAlert As SelvaZa.SEOInformer.MessageControl
+    Friend WithEvents msgctrlNoSeoControl As SelvaZa.SEOInformer.MessageControl
     Friend WithEvents pnlSpacer As System.Windows.Forms.Panel
     Friend WithEvents lnkLearnMore As System.Windows.Forms.LinkLabel
     Friend WithEvents lblNoSeoControl As System.Windows.Forms.Label
@@ -554,4 +553,3 @@ Partial Class TaskPaneMetaDescription
     Friend WithEvents rtxtMetaDesc As System.Windows.Forms.RichTextBox
     Friend WithEvents lblAlertSpacer As System.Windows.Forms.Label
 End Class
-End Namespace

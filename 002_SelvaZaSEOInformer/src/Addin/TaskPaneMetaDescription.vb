@@ -1,8 +1,7 @@
 Imports System.Windows.Forms
 
-Namespace Addin
 Public Partial Class TaskPaneMetaDescription 
-    Inherits SelvaZa.SEOInformer.Addin.TaskPaneBase
+    Inherits SelvaZa.SEOInformer.TaskPaneBase
 
     Public Overrides ReadOnly Property Title() As String
         Get
@@ -67,7 +66,7 @@ Public Partial Class TaskPaneMetaDescription
             toolWindow.LoadRTF(rtxtMetaDesc, _
                                toolWindow.PageStats.PageMetaDescription, _
                                toolWindow.SelectedKeyword, _
-                               SelvaZa.SEOInformer.ValueObjects.SEOInformerControl.KeywordMatchType.fullMatchOnly)
+                               SelvaZa.SEOInformer.SEOInformerControl.KeywordMatchType.fullMatchOnly)
 
         End If
         MyBase.LoadPanelContent()
@@ -124,4 +123,3 @@ Public Partial Class TaskPaneMetaDescription
 #End Region
 
 End Class
-End Namespace

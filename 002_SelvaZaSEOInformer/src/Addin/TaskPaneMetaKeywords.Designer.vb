@@ -1,4 +1,3 @@
-Namespace Addin
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class TaskPaneMetaKeywords
     Inherits TaskPaneBase
@@ -50,9 +49,9 @@ Partial Class TaskPaneMetaKeywords
         Me.lblKWFRecommended = New System.Windows.Forms.Label
         Me.lblMetaKeywordsInBodyRecommended = New System.Windows.Forms.Label
         Me.gboxAnalysis = New System.Windows.Forms.GroupBox
-        Me.msgctrlNoSeoControl = New SelvaZa.SEOInformer.Addin.MessageControl
+        Me.msgctrlNoSeoControl = New SelvaZa.SEOInformer.MessageControl
         Me.lblAlertSpacer = New System.Windows.Forms.Label
-        Me.msgctrlAlert = New SelvaZa.SEOInformer.Addin.MessageControl
+        Me.msgctrlAlert = New SelvaZa.SEOInformer.MessageControl
         Me.gboxContents.SuspendLayout()
         Me.pnlSpacer.SuspendLayout()
         Me.pnlHasMetaDesc.SuspendLayout()
@@ -501,10 +500,10 @@ Partial Class TaskPaneMetaKeywords
         Me.msgctrlNoSeoControl.ForeColor = System.Drawing.Color.Black
         Me.msgctrlNoSeoControl.GroupboxHeading = ""
         Me.msgctrlNoSeoControl.Heading = "Enable Meta Keyword Editing"
-        Me.msgctrlNoSeoControl.Image = SelvaZa.SEOInformer.Addin.MessageControl.Images.tip
+        Me.msgctrlNoSeoControl.Image = SelvaZa.SEOInformer.MessageControl.Images.tip
         Me.msgctrlNoSeoControl.LinkHelpText = "Learn More"
         Me.msgctrlNoSeoControl.LinkHelpTopic = "install_seo_control"
-        Me.msgctrlNoSeoControl.LinkType = SelvaZa.SEOInformer.Addin.MessageControl.HelpLinkType.learnMore
+        Me.msgctrlNoSeoControl.LinkType = SelvaZa.SEOInformer.MessageControl.HelpLinkType.learnMore
         Me.msgctrlNoSeoControl.Location = New System.Drawing.Point(9, 467)
         Me.msgctrlNoSeoControl.Margin = New System.Windows.Forms.Padding(0)
         Me.msgctrlNoSeoControl.Message = "Add an Seo Informer control to this page (or its associated Master Page) to enabl" & _
@@ -532,10 +531,10 @@ Partial Class TaskPaneMetaKeywords
         Me.msgctrlAlert.ForeColor = System.Drawing.Color.Black
         Me.msgctrlAlert.GroupboxHeading = " Alert "
         Me.msgctrlAlert.Heading = "No Meta Keywords"
-        Me.msgctrlAlert.Image = SelvaZa.SEOInformer.Addin.MessageControl.Images.warning
+        Me.msgctrlAlert.Image = SelvaZa.SEOInformer.MessageControl.Images.warning
         Me.msgctrlAlert.LinkHelpText = "Learn More"
         Me.msgctrlAlert.LinkHelpTopic = "meta_keywords"
-        Me.msgctrlAlert.LinkType = SelvaZa.SEOInformer.Addin.MessageControl.HelpLinkType.learnMore
+        Me.msgctrlAlert.LinkType = SelvaZa.SEOInformer.MessageControl.HelpLinkType.learnMore
         Me.msgctrlAlert.Location = New System.Drawing.Point(9, 165)
         Me.msgctrlAlert.Margin = New System.Windows.Forms.Padding(0)
         Me.msgctrlAlert.Message = "In order to achieve top rankings, it is recommended that you create meta keywords" & _
@@ -606,9 +605,8 @@ Partial Class TaskPaneMetaKeywords
     Friend WithEvents lblKWFRecommended As System.Windows.Forms.Label
     Friend WithEvents lblMetaKeywordsInBodyRecommended As System.Windows.Forms.Label
     Friend WithEvents gboxAnalysis As System.Windows.Forms.GroupBox
-    Friend WithEvents msgctrlNoSeoControl As SelvaZa.SEOInformer.Addin.MessageControl
+    Friend WithEvents msgctrlNoSeoControl As SelvaZa.SEOInformer.MessageControl
     Friend WithEvents lblAlertSpacer As System.Windows.Forms.Label
-    Friend WithEvents msgctrlAlert As SelvaZa.SEOInformer.Addin.MessageControl
+    Friend WithEvents msgctrlAlert As SelvaZa.SEOInformer.MessageControl
 
 End Class
-End Namespace

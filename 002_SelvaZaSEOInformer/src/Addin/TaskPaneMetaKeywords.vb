@@ -1,4 +1,3 @@
-Namespace Addin
 Public Class TaskPaneMetaKeywords
     Inherits TaskPaneBase
 
@@ -113,4 +112,3 @@ Public Class TaskPaneMetaKeywords
     End Sub
 
 End Class
-End Namespace

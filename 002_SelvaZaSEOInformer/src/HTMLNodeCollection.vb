@@ -1,0 +1,3 @@
+Public Class HTMLNodeCollection
+    Inherits List(Of HTMLNode)
+End Class

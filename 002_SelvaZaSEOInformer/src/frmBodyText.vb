@@ -1,0 +1,2 @@
+Public Class frmBodyText
+End Class
