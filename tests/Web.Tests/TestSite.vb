@@ -26,11 +26,17 @@ Public Class TestSite
         _server = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" ""{1}"" {2}", Path.Combine(here, "DevWebServer.exe"), Folder, _port)) With {.UseShellExecute = False})
     End Sub
 
+    Public ReadOnly Property Url() As String
+        Get
+            Return String.Format("http://127.0.0.1:{0}/", _port)
+        End Get
+    End Property
+
     Public Function [Get](ByVal page As String) As String
         For attempt As Integer = 1 To 50
             Try
                 Using client As New WebClient()
-                    Return client.DownloadString(String.Format("http://127.0.0.1:{0}/{1}", _port, page))
+                    Return client.DownloadString(Url & page)
                 End Using
             Catch ex As WebException When ex.Response Is Nothing AndAlso attempt < 50
                 Threading.Thread.Sleep(200)
