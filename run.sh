@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # bash run.sh test              builds everything and runs all tests
 # bash run.sh web [folder] [port]  serves a site (the example by default) through the development web server stand-in
+# bash run.sh vs [folder]          opens a site (the example by default) in the Visual Studio stand-in, with the add-in loaded
 set -eu
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
@@ -28,5 +29,10 @@ case "${1:-test}" in
     dotnet build -nologo -v q 001_SelvaZaSEOInformer/src/SelvaZaSEOInformer.vbproj
     dotnet build -nologo -v q stubs/DevWebServer/DevWebServer.vbproj
     exec mono stubs/DevWebServer/bin/Debug/net48/DevWebServer.exe "${2:-example}" "${3:-8080}"
+    ;;
+  vs)
+    dotnet build -nologo -v q 001_SelvaZaSEOInformer/src/SelvaZaSEOInformer.vbproj
+    dotnet build -nologo -v q stubs/VisualStudio/VisualStudio.vbproj
+    exec mono stubs/VisualStudio/bin/Debug/net48/VisualStudio.exe "${2:-example}"
     ;;
 esac
