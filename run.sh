@@ -33,6 +33,10 @@ case "${1:-test}" in
   vs)
     dotnet build -nologo -v q 001_SelvaZaSEOInformer/src/SelvaZaSEOInformer.vbproj
     dotnet build -nologo -v q stubs/VisualStudio/VisualStudio.vbproj
-    exec mono stubs/VisualStudio/bin/Debug/net48/VisualStudio.exe "${2:-example}"
+    dotnet build -nologo -v q stubs/LicenceServer/LicenceServer.vbproj
+    # The licence server stand-in listens where VisualStudio.exe.config sends the licence server's address.
+    mono stubs/LicenceServer/bin/Debug/net48/LicenceServer.exe 8731 & licence=$!
+    trap 'kill $licence' EXIT
+    mono stubs/VisualStudio/bin/Debug/net48/VisualStudio.exe "${2:-example}"
     ;;
 esac

@@ -29,6 +29,39 @@ Public Class IdeSession
         Loop
     End Sub
 
+    ''' <summary>Answers the next modal dialog that opens, as a user would, while the action runs.</summary>
+    Public Shared Sub Answer(ByVal handler As Action(Of Form), ByVal action As Action)
+        Dim seen As New List(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim timer As New Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso Not seen.Contains(f))
+                                   If dialog Is Nothing Then Return
+                                   seen.Add(dialog)
+                                   handler(dialog)
+                               End Sub
+        timer.Start()
+        action()
+        timer.Stop()
+    End Sub
+
+    ''' <summary>The first control of that type inside the parent, or one of that name.</summary>
+    Public Shared Function Find(Of T As Control)(ByVal parent As Control, Optional ByVal name As String = Nothing) As T
+        For Each c As Control In parent.Controls
+            If TypeOf c Is T AndAlso (name Is Nothing OrElse c.Name = name) Then Return CType(c, T)
+            Dim inner As T = Find(Of T)(c, name)
+            If inner IsNot Nothing Then Return inner
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>Waits for the SEO Informer window to finish analysing its page.</summary>
+    Public Function Analysed() As SEOInformerControl
+        Dim control As SEOInformerControl = ToolWindow(Of SEOInformerControl)()
+        WaitFor(Function() control.PageStats IsNot Nothing AndAlso Not control.PageStats.IsLoading)
+        Application.DoEvents()
+        Return control
+    End Function
+
     Public Function Page(ByVal name As String) As String
         Return Path.Combine(Folder, name)
     End Function

@@ -4,19 +4,59 @@ Imports VisualStudio
 ''' <summary>Jobs A1 to A10 through Connect as the Visual Studio stand-in starts it.</summary>
 Public Class IdeTests
 
+    Private Shared Sub OpenSeoInformer(ByVal ide As IdeSession)
+        Dim command As ToolStripItem = ide.Host.ToolsMenu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Search Engine Optimization")
+        command.PerformClick()
+    End Sub
+
     <Fact>
-    Public Sub ToolsCommandOpensTheWindowAndAnalysesTheActivePage()
+    Public Sub A1_ToolsCommandNeedsAWebProject()
         Using ide As New IdeSession()
-            Dim command As ToolStripItem = ide.Host.ToolsMenu.DropDownItems.Cast(Of ToolStripItem)().First(Function(i) i.Text = "Search Engine Optimization")
-            ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
-            command.PerformClick()
+            OpenSeoInformer(ide)
+            Assert.True(ide.ToolWindow(Of SEOInformerControl)().Parent.Visible)
+            Dim message As String = Nothing
+            ide.Host.CloseSolution()
+            IdeSession.Answer(Sub(f)
+                                  ' Mono's message box draws its text, which it keeps in a field.
+                                  message = String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f)))
+                                  f.Close()
+                              End Sub, Sub() OpenSeoInformer(ide))
+            Assert.Contains("Please open a web project first", message)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A2_A3_A5_ActivePageIsAnalysedForItsKeywordsAndEditsShowOnTheNextAnalysis()
+        Using ide As New IdeSession()
+            OpenSeoInformer(ide)
             Dim control As SEOInformerControl = ide.ToolWindow(Of SEOInformerControl)()
-            Assert.NotNull(control)
-            IdeSession.WaitFor(Function() control.PageStats IsNot Nothing AndAlso Not control.PageStats.IsLoading)
-            Application.DoEvents()
+            control.LoadPageStats(True)
+            Assert.Equal("No Document Selected", control.MessageControl1.Heading)
+
+            ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
+            ide.Analysed()
             Assert.Null(control.PageStats.Exception)
             Assert.Equal("Oak garden furniture", control.PageStats.PageTitle)
-            Assert.True(control.PageStats.HaveSeoControl)
+            Assert.Equal("garden furniture", control.SelectedKeyword)
+            Dim titlePane As TaskPaneTitle = IdeSession.Find(Of TaskPaneTitle)(control)
+            Assert.Equal("3", IdeSession.Find(Of TableLayoutPanel)(titlePane, "tblStats").GetControlFromPosition(1, 1).Text)
+            control.SelectToolStripItem(3)
+            Assert.Equal("Page Title", control.PanelHeading1.Heading)
+
+            ' A3: a secondary keyword goes last into SEO.config and the keyword box.
+            control.AddPageWord("garden bench ", False)
+            Assert.Contains("optimization-keywords=""garden furniture,oak bench,garden bench""", File.ReadAllText(ide.Page("SEO.config")))
+            Assert.Equal(New Object() {"garden furniture", "oak bench", "garden bench"}, control.ToolStripComboPagewords.Items.Cast(Of Object)())
+            ' A typed keyword is analysed at once.
+            control.ToolStripComboPagewords.Text = "oak"
+            control.LoadPageStats(False)
+            Assert.Equal(1, control.PageStats("title_keyword_frequency").Value)
+
+            ' A5: a title saved to SEO.config is rendered by SeoControl and shows on the next analysis.
+            control.Data.Title("~/Default.aspx") = "Handmade oak benches"
+            control.LoadPageStats(True)
+            ide.Analysed()
+            Assert.Equal("Handmade oak benches", control.PageStats.PageTitle)
         End Using
     End Sub
 End Class
