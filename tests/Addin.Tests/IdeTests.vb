@@ -59,4 +59,68 @@ Public Class IdeTests
             Assert.Equal("Handmade oak benches", control.PageStats.PageTitle)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub A4_DensityAnalysisAddsAPhraseAsKeyword()
+        Using ide As New IdeSession()
+            ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
+            OpenSeoInformer(ide)
+            Dim control As SEOInformerControl = ide.Analysed()
+            control.mnuDensityAnalysis.PerformClick()
+            Dim pane As TaskPaneDensityAnalysis = IdeSession.Find(Of TaskPaneDensityAnalysis)(control)
+            pane.comboMinDensity.Text = "5"
+            pane.btnGo.PerformClick()
+            Dim words As List(Of String) = pane.dgvResults.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(0).Value)).ToList()
+            Assert.Contains("garden", words)
+            Assert.DoesNotContain("by", words)
+            pane.dgvResults.Rows(words.IndexOf("garden")).Selected = True
+            pane.mnuPrimaryKeyword.PerformClick()
+            Assert.Equal("garden", control.ToolStripComboPagewords.Items(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A6_ActivatedPageIsAnalysedSavingReloadsAndClosingTheSolutionClosesTheWindows()
+        Using ide As New IdeSession()
+            ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
+            OpenSeoInformer(ide)
+            Dim control As SEOInformerControl = ide.Analysed()
+            ide.Host.Ide.ItemOperations.OpenFile(ide.Page("About.aspx"))
+            ide.Analysed()
+            Assert.Equal("~/About.aspx", control.getRelativeDocumentPath())
+            Assert.Equal("About the workshop", control.PageStats.PageTitle)
+
+            Dim before As PageStats = control.PageStats
+            ide.Host.Ide.ActiveDocument.Save()
+            ide.Analysed()
+            Assert.NotSame(before, control.PageStats)
+
+            control.ShowMetaManager()
+            Assert.NotNull(ide.ToolWindow(Of MetaManagerControl)())
+            ide.Host.CloseSolution()
+            Assert.Null(ide.ToolWindow(Of SEOInformerControl)())
+            Assert.Null(ide.ToolWindow(Of MetaManagerControl)())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A7_AboutLinkAnalysesARemotePage()
+        Using ide As New IdeSession()
+            OpenSeoInformer(ide)
+            Dim control As SEOInformerControl = ide.ToolWindow(Of SEOInformerControl)()
+            Dim url As String = CStr(ide.Host.Project.Properties.Item("BrowseURL").Value) & "About.aspx"
+            ide.Host.Project.Object.EnsureServerRunning()
+            IdeSession.Answer(Sub(f)
+                                  If TypeOf f Is frmAbout Then
+                                      IdeSession.Find(Of LinkLabel)(f, "linkPageAnalyzer").GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(IdeSession.Find(Of LinkLabel)(f, "linkPageAnalyzer"), {EventArgs.Empty})
+                                  Else
+                                      IdeSession.Find(Of TextBox)(f).Text = url
+                                      f.AcceptButton.PerformClick()
+                                  End If
+                              End Sub, Sub() control.mnuAbout.PerformClick())
+            ide.Analysed()
+            Assert.Equal("About the workshop", control.PageStats.PageTitle)
+            Assert.Equal(url, control.btnCurrentDocumentName.Text)
+        End Using
+    End Sub
 End Class
