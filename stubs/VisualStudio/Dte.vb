@@ -49,6 +49,7 @@ Public Class Ide
 
     ''' <summary>Makes the window the active one and raises WindowEvents.WindowActivated.</summary>
     Public Sub Activate(ByVal window As WindowObject)
+        If window Is ActiveWindow Then Return
         Dim lost As WindowObject = ActiveWindow
         ActiveWindow = window
         Events.RaiseWindowActivated(window, lost)
@@ -227,7 +228,8 @@ Public Class WindowObject
             Return Form IsNot Nothing AndAlso Form.Visible
         End Get
         Set(ByVal value As Boolean)
-            If value Then Form.Show() Else Form.Hide()
+            ' Showing a tool window activates it, as in Visual Studio.
+            If value Then Form.Show() : Activate() Else Form.Hide()
         End Set
     End Property
 
@@ -309,7 +311,7 @@ Public Class SolutionObject
     Public ReadOnly Projects As New AutomationList
 
     Public Function AllItems() As IEnumerable(Of ProjectItemObject)
-        Return Projects.Items.Cast(Of ProjectObject)().SelectMany(Function(p) p.ProjectItems.AllItems())
+        Return Projects.Items.Cast(Of ProjectObject)().SelectMany(Function(p) p.Root.AllItems())
     End Function
 End Class
 
@@ -319,7 +321,8 @@ Public Class ProjectObject
     Public ReadOnly Kind As String = SelvaZa.SEOInformer.Connect.Constants.projectKindWeb
     Public ReadOnly Properties As New AutomationList
     Public ReadOnly Globals As New GlobalsObject
-    Public ReadOnly ProjectItems As ProjectItemObject
+    Public ReadOnly Root As ProjectItemObject
+    Public ReadOnly ProjectItems As AutomationList
     Public ReadOnly [Object] As WebSiteObject
     Public ReadOnly Folder As String
 
@@ -328,7 +331,8 @@ Public Class ProjectObject
         Properties.Items.Add(New PropertyObject("FullPath", Me.Folder))
         Properties.Items.Add(New PropertyObject("BrowseURL", String.Format("http://127.0.0.1:{0}/", port)))
         Properties.Items.Add(New PropertyObject("EnableVsWebServer", True))
-        ProjectItems = New ProjectItemObject(Me.Folder)
+        Root = New ProjectItemObject(Me.Folder)
+        ProjectItems = Root.ProjectItems
         [Object] = New WebSiteObject(Me.Folder, port)
     End Sub
 

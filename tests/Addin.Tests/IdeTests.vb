@@ -1,4 +1,5 @@
 Imports System.Windows.Forms
+Imports System.Diagnostics
 Imports VisualStudio
 
 ''' <summary>Jobs A1 to A10 through Connect as the Visual Studio stand-in starts it.</summary>
@@ -122,5 +123,107 @@ Public Class IdeTests
             Assert.Equal("About the workshop", control.PageStats.PageTitle)
             Assert.Equal(url, control.btnCurrentDocumentName.Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub A8_MetadataManagerEditsEveryPagesEntry()
+        Using ide As New IdeSession()
+            File.WriteAllText(ide.Page("SEO.config"), File.ReadAllText(ide.Page("SEO.config")).Replace("</pages>", "<page url=""~/Gone.aspx"" page-title=""Gone"" /></pages>"))
+            OpenSeoInformer(ide)
+            ide.ToolWindow(Of SEOInformerControl)().ShowMetaManager()
+            Dim manager As MetaManagerControl = ide.ToolWindow(Of MetaManagerControl)()
+            Dim grid As DataGridView = IdeSession.Find(Of DataGridView)(manager)
+            Assert.Equal(New String() {"~/About.aspx", "~/Default.aspx", "~/Gone.aspx"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
+
+            manager.btnRight.PerformClick()
+            Assert.Equal("~/Default.aspx", manager.txtUrl.Text)
+            manager.txtPageTitle.Text = "Benches and tables"
+            ' Leaving the text box validates it, which writes it to the bound entry.
+            manager.ValidateChildren()
+            manager.btnSave.PerformClick()
+            Assert.Contains("page-title=""Benches and tables""", File.ReadAllText(ide.Page("SEO.config")))
+
+            manager.mnuLoadStats.PerformClick()
+            Assert.Equal("Benches and tables", ide.Analysed().PageStats.PageTitle)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A9_ResearchKeywordsListsTheProviders()
+        Using ide As New IdeSession()
+            OpenSeoInformer(ide)
+            ide.ToolWindow(Of SEOInformerControl)().mnuResearchKeywords.PerformClick()
+            Dim research As keywordResearchControl = ide.ToolWindow(Of keywordResearchControl)()
+            Assert.Equal(8, research.comboProviders.Items.Count)
+            Assert.False(research.btnRefresh.Enabled)
+            research.comboProviders.SelectedIndex = 0
+            Assert.True(research.btnRefresh.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A10_OptionsPageShowsEveryRecommendationLockedWhileNotActivated()
+        Using ide As New IdeSession()
+            Dim categories As Integer = 0
+            Dim editorEnabled As Boolean = True
+            Dim description As String = Nothing
+            ide.Host.ShowOptions(Sub(page, dialog)
+                                     Dim root As TreeNode = page.TreeView1.Nodes(0)
+                                     categories = root.Nodes.Count
+                                     page.TreeView1.SelectedNode = root.Nodes(CInt(PagePropertyCategory.pageIssues)).Nodes(0)
+                                     editorEnabled = page.BooleanSettingControl1.Enabled
+                                     description = page.lblDescription.Text
+                                     dialog.Close()
+                                 End Sub)
+            Assert.Equal(16, categories)
+            Assert.False(editorEnabled)
+            Assert.False(String.IsNullOrEmpty(description))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A11_ActivationIsRefusedAndTheLinksGoThroughNav()
+        Dim port As Integer
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        port = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+        Dim licence As Process = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {1}", Path.Combine(Path.GetDirectoryName(GetType(IdeTests).Assembly.Location), "LicenceServer.exe"), port)) With {.UseShellExecute = False})
+        Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & port, True)
+        Try
+            Using ide As New IdeSession()
+                OpenSeoInformer(ide)
+                Dim control As SEOInformerControl = ide.ToolWindow(Of SEOInformerControl)()
+                Dim status As String = Nothing
+                IdeSession.Answer(Sub(f)
+                                      Dim activate As frmActivate = CType(f, frmActivate)
+                                      activate.txtProductKey.Text = "ANY-KEY"
+                                      activate.txtEmail.Text = "someone@example.com"
+                                      For attempt As Integer = 1 To 50
+                                          activate.OK_Button.PerformClick()
+                                          If activate.lblStatus.Text.Contains("The product key is not valid.") Then Exit For
+                                          Threading.Thread.Sleep(100)
+                                      Next
+                                      status = activate.lblStatus.Text
+                                      activate.Close()
+                                  End Sub, Sub() control.mnuActivate.PerformClick())
+                Assert.Contains("The product key is not valid.", status)
+                Assert.False(Activation.IsActived())
+                control.mnuMore.ShowDropDown()
+                Assert.True(control.mnuPurchase.Available)
+
+                For Each link As ToolStripItem In {control.mnuHelp, control.mnuSupport, control.mnuPurchase}
+                    link.PerformClick()
+                Next
+                Assert.Equal(3, ide.Host.Ide.Navigated.Count)
+                Assert.Contains("appRequest=help", ide.Host.Ide.Navigated(0))
+                Assert.Contains("appRequest=Support", ide.Host.Ide.Navigated(1))
+                Assert.Contains("appRequest=Buy", ide.Host.Ide.Navigated(2))
+            End Using
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+            licence.Kill()
+        End Try
     End Sub
 End Class
