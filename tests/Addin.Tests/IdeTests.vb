@@ -53,6 +53,12 @@ Public Class IdeTests
             control.LoadPageStats(False)
             Assert.Equal(1, control.PageStats("title_keyword_frequency").Value)
 
+            ' A5: the configured domain is kept in the project's globals and stands for the page's host.
+            control.ProjectDomainName = "www.example.com"
+            Assert.Equal("www.example.com", control.ProjectDomainName)
+            control.LoadPageStats(True)
+            Assert.Equal("www.example.com/Default.aspx", ide.Analysed().PageStats.PageURL)
+
             ' A5: a title saved to SEO.config is rendered by SeoControl and shows on the next analysis.
             control.Data.Title("~/Default.aspx") = "Handmade oak benches"
             control.LoadPageStats(True)
