@@ -16,7 +16,6 @@ Public Class HostForm
     Private ReadOnly _pages As New ToolStripMenuItem("&Open Page")
     Private ReadOnly _documents As New ListBox With {.Dock = DockStyle.Fill}
     Private ReadOnly _status As New ToolStripStatusLabel
-    Private ReadOnly _commands As New Dictionary(Of ToolStripItem, CommandObject)
 
     <STAThread>
     Public Shared Sub Main(ByVal args As String())
@@ -68,7 +67,6 @@ Public Class HostForm
     ''' <summary>Puts the add-in's command on the Tools menu; a click asks QueryStatus, then Exec.</summary>
     Public Sub AddToolsCommand(ByVal command As CommandObject, ByVal position As Integer)
         Dim item As New ToolStripMenuItem(command.ButtonText)
-        _commands(item) = command
         AddHandler item.Click, Sub() RunCommand(command.Name)
         _tools.DropDownItems.Insert(Math.Min(position - 1, _tools.DropDownItems.Count), item)
     End Sub
