@@ -171,17 +171,20 @@ Public Class IdeTests
     Public Sub A10_OptionsPageShowsEveryRecommendationLockedWhileNotActivated()
         Using ide As New IdeSession()
             Dim categories As Integer = 0
+            Dim italics As Integer = 0
             Dim editorEnabled As Boolean = True
             Dim description As String = Nothing
             ide.Host.ShowOptions(Sub(page, dialog)
                                      Dim root As TreeNode = page.TreeView1.Nodes(0)
                                      categories = root.Nodes.Count
+                                     italics = root.Nodes(CInt(PagePropertyCategory.italicizedText)).Nodes.Count
                                      page.TreeView1.SelectedNode = root.Nodes(CInt(PagePropertyCategory.pageIssues)).Nodes(0)
                                      editorEnabled = page.BooleanSettingControl1.Enabled
                                      description = page.lblDescription.Text
                                      dialog.Close()
                                  End Sub)
             Assert.Equal(16, categories)
+            Assert.Equal(3, italics)
             Assert.False(editorEnabled)
             Assert.False(String.IsNullOrEmpty(description))
         End Using
