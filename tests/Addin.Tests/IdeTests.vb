@@ -41,6 +41,11 @@ Public Class IdeTests
             Assert.Equal("garden furniture", control.SelectedKeyword)
             Dim titlePane As TaskPaneTitle = IdeSession.Find(Of TaskPaneTitle)(control)
             Assert.Equal("3", IdeSession.Find(Of TableLayoutPanel)(titlePane, "tblStats").GetControlFromPosition(1, 1).Text)
+            ' The summary shows a status per section, and the error log: SeoControl and the module
+            ' both wrote the meta tags.
+            Dim summary As TaskPaneSummary = IdeSession.Find(Of TaskPaneSummary)(control)
+            Assert.NotNull(summary.picturePageTitle.Image)
+            Assert.Contains(summary.gridViewErrorLog.Rows.Cast(Of DataGridViewRow)(), Function(r) CStr(r.Cells(0).Value).StartsWith("Meta description tag detected twice"))
             control.SelectToolStripItem(3)
             Assert.Equal("Page Title", control.PanelHeading1.Heading)
 
