@@ -14,7 +14,7 @@ case "${1:-test}" in
     runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)/xunit.console.exe
     total=0; failed=0
     for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
-      out=$(xvfb-run -a mono "$runner" "$dll" -noshadow 2>&1) || true
+      out=$(xvfb-run -a mono "$runner" "$dll" -noshadow -parallel none 2>&1) || true
       echo "$out"
       line=$(echo "$out" | grep -E 'Total: [0-9]+' | tail -n 1)
       [ -n "$line" ] || { echo "no summary from $dll"; exit 1; }
