@@ -641,7 +641,8 @@ Partial Public Class SEOInformerControl
                     ' Moving past the match start ends the loop. For "seo tools seo" and the
                     ' keyword "seo": matches at 0 and 10, then a search from 11 returns -1.
                     Do While startPos < text.Length
-                        startPos = .Find(keyword, startPos, RichTextBoxFinds.WholeWord)
+                        ' An empty keyword finds nothing, as on .NET (Mono's Find throws for it).
+                        startPos = If(keyword = "", -1, .Find(keyword, startPos, RichTextBoxFinds.WholeWord))
                         If startPos < 0 Then Exit Do
 
                         .SelectionFont = boldFont

@@ -133,6 +133,10 @@ Public Class IdeTests
             ide.Analysed()
             Assert.Equal("About the workshop", control.PageStats.PageTitle)
             Assert.Equal(url, control.btnCurrentDocumentName.Text)
+            ' A remote page has no keywords: its panes still show their values, with no page error.
+            Assert.Equal("", control.SelectedKeyword)
+            Assert.False(control.MessageControl1.Visible)
+            Assert.Equal("About the workshop", IdeSession.Find(Of RichTextBox)(IdeSession.Find(Of TaskPaneTitle)(control), "rtxtPageTitle").Text)
         End Using
     End Sub
 
