@@ -22,14 +22,16 @@ Public Class XMLSEOProvider
             name = "XMLSEOProvider"
         End If
 
+        ' ProviderBase.Initialize takes the description out of config, so it is read first.
+        Dim configured As String = If(config Is Nothing, Nothing, config("description"))
         If Not config Is Nothing Then
             MyBase.Initialize(name, config)
         End If
 
-        If config Is Nothing OrElse String.IsNullOrEmpty(config("description")) Then
+        If String.IsNullOrEmpty(configured) Then
             _description = "XML SEO Provider. Uses SEO.config"
         Else
-            _description = config("description")
+            _description = configured
         End If
 
         If config Is Nothing OrElse String.IsNullOrEmpty(config("ApplicationName")) Then
@@ -99,14 +101,16 @@ Public Class XMLSEOProvider
     End Function
 
     ''' <summary>
-    ''' Reads the file on the first call only and returns the same list afterwards, never Nothing. A
-    ''' missing file gives an empty list; a read error keeps the items read before it.
+    ''' Reads the file on the first call only and returns the same list afterwards. A missing file
+    ''' gives an empty list; a read error is thrown and nothing is kept, so no save can rewrite the
+    ''' file from a part of it.
     ''' </summary>
     Public Overrides Function getSEOItems() As List(Of SEOItem)
         If _SEOItems Is Nothing Then
             _SEOItems = New List(Of SEOItem)
 
-            If File.Exists(Me._xmlFile) Then
+            ' An empty file holds no entries, like a missing one.
+            If File.Exists(Me._xmlFile) AndAlso New FileInfo(Me._xmlFile).Length > 0 Then
                 Dim xmlreader As XmlReader = Nothing
 
                 Try
@@ -133,6 +137,8 @@ Public Class XMLSEOProvider
                         End If
                     Loop
                 Catch
+                    _SEOItems = Nothing
+                    Throw
                 Finally
                     If Not xmlreader Is Nothing Then
                         xmlreader.Close()
@@ -168,7 +174,7 @@ Public Class XMLSEOProvider
     Public Overrides Sub DeleteSEOItem(ByVal url As String)
         ' Exit For is needed because continuing the For Each after Remove would throw. This
         ' comparison is case-sensitive, unlike getSEOItem.
-        For Each item As SEOItem In _SEOItems
+        For Each item As SEOItem In getSEOItems()
             If item.URL = url Then
                 _SEOItems.Remove(item)
                 Exit For
@@ -188,7 +194,7 @@ Public Class XMLSEOProvider
 
     ''' <summary>
     ''' Writes a pages root with one page element per item that has a URL. Empty values are left
-    ''' out, so clearing a field drops its attribute. Errors are ignored.
+    ''' out, so clearing a field drops its attribute. A write error is thrown to the caller.
     ''' </summary>
     Private Sub save()
         If Not _SEOItems Is Nothing Then
@@ -217,7 +223,7 @@ Public Class XMLSEOProvider
                 xmlwriter.WriteEndElement()
                 xmlwriter.Flush()
             Catch ex As Exception
-                'if anything happens here, just ignore it!
+                Throw
             Finally
                 If Not xmlwriter Is Nothing Then
                     xmlwriter.Close()

@@ -62,8 +62,21 @@ Public Class DataTests
         Assert.ThrowsAny(Of Exception)(Sub() data.InsertSEOItem(New SEOItem("~/HOME.aspx")))
         data.DeleteSEOItem("~/home.aspx")
         Assert.Equal("Home", Reread().Title("~/Home.aspx"))
-        data.DeleteSEOItem("~/Home.aspx")
+        ' A new SEOData deletes before it has read anything.
+        Reread().DeleteSEOItem("~/Home.aspx")
         Assert.Empty(Reread().GetSEOItems())
+    End Sub
+
+    <Fact>
+    Public Sub AChangeThatCannotBeReadOrWrittenWholeFails()
+        ' A file cut off partway is not rewritten from the entries before the cut.
+        Const broken As String = "<pages><page url=""~/a.aspx"" page-title=""A"" /><page url="
+        File.WriteAllText(_file, broken)
+        Assert.ThrowsAny(Of Exception)(Sub() Reread().Title("~/b.aspx") = "B")
+        Assert.Equal(broken, File.ReadAllText(_file))
+        ' A file in a missing folder can't be written.
+        Dim nowhere As New SEOData(Path.Combine(_file & ".missing", "SEO.config"))
+        Assert.ThrowsAny(Of Exception)(Sub() nowhere.Title("~/b.aspx") = "B")
     End Sub
 
     <Fact>
