@@ -91,16 +91,18 @@ Public Class XMLSEOProvider
     Public Overrides Sub Initialize(ByVal name As String, ByVal config As System.Collections.Specialized.NameValueCollection)
         If String.IsNullOrEmpty(name) Then name = "XMLSEOProvider"
 
+        ' ProviderBase.Initialize takes the description out of config, so it is read first.
+        Dim configured As String = If(config Is Nothing, Nothing, config("description"))
         ' ProviderBase.Initialize rejects a Nothing config, so it is skipped when SEOData calls
         ' Initialize(Nothing, Nothing).
         If config IsNot Nothing Then
             MyBase.Initialize(name, config)
         End If
 
-        If config Is Nothing OrElse String.IsNullOrEmpty(config("description")) Then
+        If String.IsNullOrEmpty(configured) Then
             _description = "XML SEO Provider. Uses SEO.config"
         Else
-            _description = config("description")
+            _description = configured
         End If
 
         If config Is Nothing OrElse String.IsNullOrEmpty(config("ApplicationName")) Then
@@ -165,13 +167,14 @@ Public Class XMLSEOProvider
 
 
     ''' <summary>
-    ''' A missing file gives an empty list. If a read error occurs, the items parsed before it are
-    ''' kept and cached.
+    ''' A missing file gives an empty list. A read error is thrown and nothing is cached, so no save
+    ''' can rewrite the file from the items parsed before it.
     ''' </summary>
     Public Overrides Function getSEOItems() As System.Collections.Generic.List(Of SEOItem)
         If _SEOItems Is Nothing Then
             _SEOItems = New List(Of SEOItem)
-            If File.Exists(_xmlFile) Then
+            ' An empty file holds no entries, like a missing one.
+            If File.Exists(_xmlFile) AndAlso New FileInfo(_xmlFile).Length > 0 Then
                 Dim reader As XmlReader = Nothing
                 Try
                     reader = XmlReader.Create(_xmlFile)
@@ -197,7 +200,8 @@ Public Class XMLSEOProvider
                         End If
                     End While
                 Catch ex As Exception
-                    ' Nothing  
+                    _SEOItems = Nothing
+                    Throw
                 Finally
                     If reader IsNot Nothing Then reader.Close()
                 End Try
@@ -253,7 +257,7 @@ Public Class XMLSEOProvider
 
     ''' <summary>
     ''' Rewrites the whole file from the cache, skipping items without a URL and empty attribute
-    ''' values. Write errors are swallowed, so memory and file can disagree afterwards.
+    ''' values. A write error is thrown to the caller.
     ''' </summary>
     Private Sub save()
         ' When nothing has been loaded, the file is left untouched rather than overwritten with an
@@ -284,7 +288,7 @@ Public Class XMLSEOProvider
             writer.WriteEndElement()
             writer.Flush()
         Catch ex As Exception
-            ' Nothing
+            Throw
         Finally
             If writer IsNot Nothing Then writer.Close()
         End Try
