@@ -73,11 +73,11 @@ Public Class Robots
         If Not robotsEntry.StartsWith(ROBOTS_COMMENT) _
             AndAlso robotsEntry.Contains(DISALLOW_TEXT) Then
 
-            ' The path starts one character past the colon, which passes over the space usually
-            ' written there, and is then trimmed.
+            ' The path starts right after the colon and is trimmed, so it is read with or without
+            ' a space there, and an empty Disallow gives an empty path.
             Dim folder As String = robotsEntry.Substring( _
                                                 robotsEntry.IndexOf(DISALLOW_TEXT) _
-                                                + DISALLOW_TEXT.Length + 1).Trim()
+                                                + DISALLOW_TEXT.Length).Trim()
             ' Only an entry equal to the whole local path counts. A Disallow naming a folder does
             ' not match a page inside that folder.
             If folder = pagePath Then

@@ -335,9 +335,12 @@ Public Class SEOStats
             strURL = String.Empty
         End Try
 
-        ' A string comparison that is true for any non-empty string. A Nothing value compares
-        ' as empty.
-        If strURL > String.Empty Then
+        ' A link met before BODY is logged and dropped, like the other body content. The
+        ' string comparison is true for any non-empty string, and a Nothing value compares as
+        ' empty.
+        If Body Is Nothing Then
+            m_oErrorLog.Add(New ErrorResult(PageSection.Linking, "Hyperlink appears outside of body. Content will be ignored."))
+        ElseIf strURL > String.Empty Then
             If strURL.Contains(DOMAIN_PREFIX) Then
                 ' A case-insensitive substring test anywhere in the URL, not a host
                 ' comparison. With an empty DomainName, every absolute link matches.
@@ -552,7 +555,7 @@ Public Class SEOStats
                             If Not MetaKeywords Is Nothing Then
                                 ErrorLog.Add(New ErrorResult(PageSection.MetaKeywords, "Meta keywords tag detected twice. Tag will be ignored."))
                             Else
-                                m_oMetaKeywords = New PageFactor(IIf(Not oMetaElement.Attributes.Item("CONTENT") Is Nothing, oMetaElement.Attributes.Item("CONTENT").Value, ""), "", oMetaElement.ToString)
+                                m_oMetaKeywords = New PageFactor(If(Not oMetaElement.Attributes.Item("CONTENT") Is Nothing, oMetaElement.Attributes.Item("CONTENT").Value, ""), "", oMetaElement.ToString)
 
                                 If Not IsNothing(oMetaElement.Attributes("ID")) Then
                                     ' The tag counts as coming from the SEO control only when
@@ -565,7 +568,7 @@ Public Class SEOStats
                             If Not MetaDescription Is Nothing Then
                                 ErrorLog.Add(New ErrorResult(PageSection.MetaDescription, "Meta description tag detected twice. Tag will be ignored."))
                             Else
-                                m_oMetaDescription = New PageFactor(IIf(Not oMetaElement.Attributes.Item("CONTENT") Is Nothing, oMetaElement.Attributes.Item("CONTENT").Value, ""), "", oMetaElement.ToString)
+                                m_oMetaDescription = New PageFactor(If(Not oMetaElement.Attributes.Item("CONTENT") Is Nothing, oMetaElement.Attributes.Item("CONTENT").Value, ""), "", oMetaElement.ToString)
                                 If Not IsNothing(oMetaElement.Attributes("ID")) Then
                                     m_oMetaDescription.FromSEOControl = (oMetaElement.Attributes("ID").Value.ToLower = "seo_informer_meta_description")
                                 End If
@@ -573,7 +576,7 @@ Public Class SEOStats
                         ' The tag counts as the control marker only when CONTENT is "true", in
                         ' any case.
                         Case "seo_informer".ToUpper
-                            Dim strControlState As String = IIf(Not oMetaElement.Attributes.Item("CONTENT") Is Nothing, oMetaElement.Attributes.Item("CONTENT").Value, "").ToUpper
+                            Dim strControlState As String = If(Not oMetaElement.Attributes.Item("CONTENT") Is Nothing, oMetaElement.Attributes.Item("CONTENT").Value, "").ToUpper
 
                             If (strControlState = "TRUE") Then
                                 m_bHasSeoControl = True

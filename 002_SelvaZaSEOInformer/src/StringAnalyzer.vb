@@ -583,6 +583,8 @@ Friend Class StringAnalyzer
 
         strSourceText = UCase(StringAnalyzer.TextToParseObj(strSourceText).Keywords)
         strKeywordPhrase = UCase(StringAnalyzer.TextToParseObj(strKeywordPhrase).Keywords)
+        ' A phrase of dividers alone, such as "-", holds no word to find.
+        If strKeywordPhrase = String.Empty Then Return False
 
         iCurrentPos = InStr(strSourceText, strKeywordPhrase)
         While iCurrentPos > 0
@@ -623,6 +625,8 @@ Friend Class StringAnalyzer
 
         strSourceText = UCase(StringAnalyzer.TextToParseObj(strSourceText).Keywords)
         strKeywordPhrase = UCase(StringAnalyzer.TextToParseObj(strKeywordPhrase).Keywords)
+        ' A phrase of dividers alone, such as "-", holds no word to find.
+        If strKeywordPhrase = String.Empty Then Return 0
 
         iCurrentPos = InStr(strSourceText, strKeywordPhrase)
         While iCurrentPos > 0
@@ -718,7 +722,7 @@ Friend Class StringAnalyzer
 
                     For Each strTempKeyword In oResultsList
 
-                        If StringAnalyzer.IsStopWord(oCorpus(iCount - 1).ToString) Then
+                        If Not bIncludeStopWords AndAlso StringAnalyzer.IsStopWord(oCorpus(iCount - 1).ToString) Then
                             bIsNotValid = False
                             Exit For
                         End If
@@ -915,13 +919,15 @@ Friend Class StringAnalyzer
 
         strTempSource = UCase(oTempAnalysis.Keywords)
         strTempKeyword = UCase(oResult.Keywords)
+        ' A phrase of dividers alone, such as "-", holds no word to find.
+        If strTempKeyword = String.Empty Then Return Nothing
 
         iCurrentPos = InStr(strTempSource, strTempKeyword)
         While iCurrentPos > 0
             iCount += 1
-            ' The raw trimmed phrase length is used, which fits the padded search only when the
-            ' phrase's words are separated by single spaces.
-            strTempSource = strTempSource.Substring(iCurrentPos + strKeywordPhrase.Length + WORD_SEPERATOR_TOKEN.Length - 1)
+            ' As in GetKeywordFrequency, the cut steps back one space from the end of the padded
+            ' match, so adjacent occurrences each count.
+            strTempSource = strTempSource.Substring(iCurrentPos - 1 + strTempKeyword.Length - WORD_SEPERATOR_TOKEN.Length)
             iCurrentPos = InStr(strTempSource, strTempKeyword)
         End While
         ' For 200 words and "red car" found 3 times, the result is 100 / (200 / 2) * 3 = 3.

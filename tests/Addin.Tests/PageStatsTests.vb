@@ -7,7 +7,8 @@ Public Class PageStatsTests
     Private ReadOnly _site As New TestSite(New Dictionary(Of String, String) From {
         {"bench.htm", "<html><head><title>Oak benches</title><meta name=description content=""Benches of oak.""></head><body>" &
             "<h1>Oak</h1><p>Oak benches made of oak. Garden benches last.</p><img src=a.png alt=""oak bench""><img src=b.png alt=""ash"">" &
-            "<a href=""/other.htm"">more oak</a></body></html>"}})
+            "<a href=""/other.htm"">more oak</a></body></html>"},
+        {"robots.txt", "User-agent: *" & vbLf & "Disallow:" & vbLf & "Disallow:/bench.htm"}})
 
     Public Sub Dispose() Implements IDisposable.Dispose
         _site.Dispose()
@@ -42,6 +43,8 @@ Public Class PageStatsTests
         Assert.False(stats("css_in_separate_file").MeetsRecommendation)
         Assert.True(stats("has_frames").MeetsRecommendation)
         Assert.Equal(1, stats("internal_link_count").Value)
+        ' An empty Disallow is passed over, and an entry without a space after the colon is read.
+        Assert.True(stats("robots_blocking").Value)
         Assert.Null(stats("no_such_key"))
 
         Assert.Equal(PageStats.SummaryStatus.green, stats.GetSummaryStatus(PagePropertyCategory.linkCount))

@@ -44,6 +44,24 @@ Public Class ParserTests
     End Sub
 
     <Fact>
+    Public Sub TagsOutOfPlaceOrWithoutContentAreLoggedOrReadAsEmpty()
+        Dim stats As SEOStats = Load("<html><head><meta name=keywords><meta name=description><meta name=seo_informer>" &
+            "<a href=""/x"">early</a></head><body>x</body></html>")
+        Assert.Equal("", stats.MetaKeywords.RawText)
+        Assert.Equal("", stats.MetaDescription.RawText)
+        Assert.False(stats.HasSeoControl)
+        Assert.Contains(stats.ErrorLog, Function(e) e.Message.StartsWith("Hyperlink appears outside of body"))
+    End Sub
+
+    <Fact>
+    Public Sub KeywordPhrasesAreMatchedByTheirWords()
+        ' Punctuation between the phrase's words does not hide the next occurrence.
+        Assert.Equal(100.0F, StringAnalyzer.GetKeywordDensity("oak bench oak bench", "oak, bench"))
+        ' With stop words included, a phrase that ends in one is listed as well.
+        Assert.Contains("carved of", StringAnalyzer.GetKeywordDensity("oak bench carved of oak", 2, 0, 100, True).Select(Function(d) d.Word))
+    End Sub
+
+    <Fact>
     Public Sub LinksAreInternalByThePagesDomainOrTheAlternateOne()
         Const html As String = "<html><body><a href=""/about.aspx"">About</a><a href='http://127.0.0.1:1/x'>Self</a>" &
             "<A HREF=http://www.example.com/>Other <b>site</b></A><a name=anchor>none</a></body></html>"
