@@ -334,11 +334,11 @@ Public Class Connect
     Dim _tempFileName As String = Nothing
     Public Sub Browse(ByVal html As String, ByVal filename As String)
         ' Write or navigation errors are swallowed, so a failed write shows nothing and reports
-        ' nothing.
+        ' nothing. The writer is closed even when the write fails.
         Try
-            Dim wr As IO.StreamWriter = New IO.StreamWriter(filename)
-            wr.Write(html)
-            wr.Close()
+            Using wr As IO.StreamWriter = New IO.StreamWriter(filename)
+                wr.Write(html)
+            End Using
             BrowseURL(filename)
         Catch ex As Exception
 

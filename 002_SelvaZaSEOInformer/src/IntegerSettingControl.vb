@@ -40,7 +40,7 @@ Public Class IntegerSettingControl
                     attr = node.OwnerDocument.CreateAttribute(arIdentifier)
                     attr.Value = x.ToString
                     node.Attributes.Append(attr)
-                Else
+                ElseIf Not IsNothing(attr) Then
                     attr.Value = x.ToString
                 End If
                 ' Raised after the XML node is updated, so the page knows there is something to

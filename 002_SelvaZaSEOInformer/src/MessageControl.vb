@@ -195,7 +195,6 @@ Public Class MessageControl
     ''' give 39 pixels.
     ''' </summary>
     Private Sub autoSizeMessage()
-        Me.MinimumMessageLines = 3
         Dim desiredLnCount As Integer = 0
         ' Null or empty text leaves the current height unchanged.
         If Not IsNothing(Me.rtxtMessage) AndAlso Not (String.IsNullOrEmpty(Me.rtxtMessage.Text)) Then
@@ -209,7 +208,7 @@ Public Class MessageControl
                 If (Me.MinimumMessageLines > 0) AndAlso (desiredLnCount < Me.MinimumMessageLines) Then
                     desiredLnCount = Me.MinimumMessageLines
                 End If
-                .Height = (desiredLnCount * Me.Font.Height) + .Margin.Vertical
+                .Height = (desiredLnCount * .Font.Height) + .Margin.Vertical
                 .ScrollBars = RichTextBoxScrollBars.Vertical
                 Me.lnkLearnMore.Focus()
             End With

@@ -445,7 +445,7 @@ Public Class SEOStats
                     End If
 
                     ' The last argument records whether the title's direct parent is HEAD.
-                    m_oTitle = New Title(strTagText, oNode.HTML, oNode.ToString, IIf(oNode.Parent.Name.ToUpper = "HEAD", True, False))
+                    m_oTitle = New Title(strTagText, oNode.HTML, oNode.ToString, IIf(oNode.Parent IsNot Nothing AndAlso oNode.Parent.Name.ToUpper = "HEAD", True, False))
                 End If
             Case "FONT"
                 handleFontTag(oNode)

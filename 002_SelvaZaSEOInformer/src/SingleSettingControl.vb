@@ -39,7 +39,8 @@ Public Class SingleSettingControl
     Private Sub numLowValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numLowValue.ValueChanged, numHighValue.ValueChanged
         If Not _loading Then
             Dim seon As Xml.XmlNode = SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
-            Dim curval As Decimal = CType(sender, NumericUpDown).Value
+            ' The boxes show percentages and the settings hold fractions, so 2.5 is stored as 0.025.
+            Dim curval As Decimal = CType(sender, NumericUpDown).Value / 100
             Dim attrname As String = "value"
             If sender Is Me.numHighValue Then
                 attrname = "highvalue"

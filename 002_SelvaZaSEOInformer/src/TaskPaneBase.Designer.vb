@@ -19,7 +19,9 @@ Partial Class TaskPaneBase
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
         Me.HelpTip1 = New helpTip()
+        Me.components.Add(Me.HelpTip1)
         Me.SuspendLayout()
         '
         'HelpTip1

@@ -71,8 +71,11 @@ Public Class TaskPaneBody
 
         Using frmContainer As New frmBodyText
             ' Loads the whole body, unlike the pane preview, which only gets PageBodyBeginning.
-            ' The Using block disposes the dialog once ShowDialog returns.
-            toolWindow.LoadRTF(frmContainer.RichTextBox1, toolWindow.PageStats.PageBody, toolWindow.SelectedKeyword, SEOInformerControl.KeywordMatchType.fullMatchOnly)
+            ' With no stats loaded the dialog opens empty. The Using block disposes the dialog
+            ' once ShowDialog returns.
+            If Not IsNothing(toolWindow.PageStats) Then
+                toolWindow.LoadRTF(frmContainer.RichTextBox1, toolWindow.PageStats.PageBody, toolWindow.SelectedKeyword, SEOInformerControl.KeywordMatchType.fullMatchOnly)
+            End If
             frmContainer.ShowDialog(Me)
         End Using
 

@@ -99,9 +99,6 @@ Public Class TaskPaneHome
         If (Me.HasChanges) Then
             Dim sLocalPath As String = toolWindow.getRelativeDocumentPath()
             If Not String.IsNullOrEmpty(sLocalPath) Then
-                Me.txtPrimary.Modified = False
-                Me.txtSecondary.Modified = False
-
                 Try
                     toolWindow.Data.SetOptimizationKeywords(sLocalPath, txtPrimary.Text, Me.txtSecondary.Lines)
                     bSuccess = True
@@ -109,10 +106,12 @@ Public Class TaskPaneHome
                     MsgBox(ex.Message)
                 End Try
             End If
-            ' The flags are cleared even when there is no path or the save throws, so both buttons
-            ' end up disabled.
-            Me.txtPrimary.Modified = False
-            Me.txtSecondary.Modified = False
+            ' The flags are cleared only after a successful save. With no path or a failed save the
+            ' edits stay, and Save and Undo stay enabled.
+            If bSuccess Then
+                Me.txtPrimary.Modified = False
+                Me.txtSecondary.Modified = False
+            End If
             EnableControls()
 
             ' Page words are reloaded in every case, but stats only after a successful save.

@@ -54,7 +54,8 @@ Public Class TaskPaneImageAlt
         Try
 
             colImageTexts = toolWindow.PageStats.GetImageAltTexts
-            ' A missing or empty list leaves the grid bound to whatever it showed before.
+            ' The previous page's texts are cleared first, so a page without images shows none.
+            dgvImageAlts.DataSource = Nothing
             If IsNothing(colImageTexts) = False AndAlso colImageTexts.Count > 0 Then
                 'Create a datatable we can use to populate the datagridview as a dataSource
                 Dim dtImageAlts As New DataTable

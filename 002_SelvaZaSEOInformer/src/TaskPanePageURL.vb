@@ -73,6 +73,7 @@ Public Class TaskPanePageURL
                     Me.toolWindow.LoadPageStats(True)
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
         ' ShowDialog does not dispose the form on close, so it is released here.

@@ -100,7 +100,7 @@ Public Class TaskPaneTitle
                     toolWindow.LoadPageStats(True)
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
 
         End If

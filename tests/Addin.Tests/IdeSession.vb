@@ -40,8 +40,21 @@ Public Class IdeSession
                                    handler(dialog)
                                End Sub
         timer.Start()
-        action()
-        timer.Stop()
+        Try
+            action()
+        Finally
+            timer.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>The text of a message box: Mono's draws it, and keeps it in a field.</summary>
+    Public Shared Function MessageOf(ByVal box As Form) As String
+        Return String.Join(" ", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(box)))
+    End Function
+
+    ''' <summary>Follows a link as a click on it does.</summary>
+    Public Shared Sub Click(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(Nothing)})
     End Sub
 
     ''' <summary>The first control of that type inside the parent, or one of that name.</summary>

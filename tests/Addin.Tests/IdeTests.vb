@@ -18,8 +18,7 @@ Public Class IdeTests
             Dim message As String = Nothing
             ide.Host.CloseSolution()
             IdeSession.Answer(Sub(f)
-                                  ' Mono's message box draws its text, which it keeps in a field.
-                                  message = String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(x) x.FieldType Is GetType(String)).Select(Function(x) x.GetValue(f)))
+                                  message = IdeSession.MessageOf(f)
                                   f.Close()
                               End Sub, Sub() OpenSeoInformer(ide))
             Assert.Contains("Please open a web project first", message)
@@ -33,6 +32,14 @@ Public Class IdeTests
             Dim control As SEOInformerControl = ide.ToolWindow(Of SEOInformerControl)()
             control.LoadPageStats(True)
             Assert.Equal("No Document Selected", control.MessageControl1.Heading)
+            ' With no page, View body opens an empty dialog, and keywords that can't be saved stay
+            ' unsaved with Save enabled.
+            IdeSession.Answer(Sub(f) f.Close(), Sub() IdeSession.Click(IdeSession.Find(Of TaskPaneBody)(control).lnkViewBody))
+            Dim home As TaskPaneHome = IdeSession.Find(Of TaskPaneHome)(control)
+            home.txtPrimary.Text = "oak"
+            home.txtPrimary.Modified = True
+            home.SaveChanges()
+            Assert.True(home.btnSave.Enabled)
 
             ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
             ide.Analysed()
@@ -69,6 +76,23 @@ Public Class IdeTests
             control.LoadPageStats(True)
             ide.Analysed()
             Assert.Equal("Handmade oak benches", control.PageStats.PageTitle)
+
+            ' A5: a title or description that can't be written to SEO.config is reported.
+            File.Delete(ide.Page("SEO.config"))
+            Directory.CreateDirectory(ide.Page("SEO.config"))
+            Dim messages As New List(Of String)
+            IdeSession.Answer(Sub(f)
+                                  If TypeOf f Is frmPageTitle OrElse TypeOf f Is frmMetaDescription Then
+                                      f.DialogResult = DialogResult.OK
+                                  Else
+                                      messages.Add(IdeSession.MessageOf(f))
+                                      f.Close()
+                                  End If
+                              End Sub, Sub()
+                                           IdeSession.Click(IdeSession.Find(Of TaskPaneTitle)(control).lnkEditPageTitle)
+                                           IdeSession.Click(IdeSession.Find(Of TaskPaneMetaDescription)(control).lnkEditDesc)
+                                       End Sub)
+            Assert.Equal(2, messages.Count)
         End Using
     End Sub
 
@@ -102,10 +126,19 @@ Public Class IdeTests
             Assert.Equal("~/About.aspx", control.getRelativeDocumentPath())
             Assert.Equal("About the workshop", control.PageStats.PageTitle)
 
+            ' Saving reloads the stats: the page, saved without its image, shows no alternate text
+            ' of the version before it.
+            Dim altTexts As DataGridView = IdeSession.Find(Of TaskPaneImageAlt)(control).dgvImageAlts
+            Assert.Equal(1, altTexts.Rows.Count)
+            File.WriteAllText(ide.Page("About.aspx"), File.ReadAllText(ide.Page("About.aspx")).Replace("<img src=""workshop.png"" alt=""the workshop"" />", ""))
+            ' The site serves the changed page once ASP.NET has seen the change.
+            Dim url As String = CStr(ide.Host.Project.Properties.Item("BrowseURL").Value) & "About.aspx"
+            IdeSession.WaitFor(Function() Not New Net.WebClient().DownloadString(url).Contains("workshop.png"))
             Dim before As PageStats = control.PageStats
             ide.Host.Ide.ActiveDocument.Save()
             ide.Analysed()
             Assert.NotSame(before, control.PageStats)
+            Assert.Equal(0, altTexts.Rows.Count)
 
             control.ShowMetaManager()
             Assert.NotNull(ide.ToolWindow(Of MetaManagerControl)())

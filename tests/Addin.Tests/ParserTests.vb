@@ -51,6 +51,8 @@ Public Class ParserTests
         Assert.Equal("", stats.MetaDescription.RawText)
         Assert.False(stats.HasSeoControl)
         Assert.Contains(stats.ErrorLog, Function(e) e.Message.StartsWith("Hyperlink appears outside of body"))
+        ' A page may leave out its html and head tags.
+        Assert.Equal("Oak", Load("<!DOCTYPE html><title>Oak</title><p>x</p>").Title.RawText)
     End Sub
 
     <Fact>

@@ -22,6 +22,15 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub MessageIsSizedToTheMinimumLinesItWasGiven()
+        Using box As New MessageControl()
+            box.MinimumMessageLines = 4
+            box.Message = "One line"
+            Assert.Equal(4 * box.MessageFont.Height + box.rtxtMessage.Margin.Vertical, box.rtxtMessage.Height)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AboutLinkAsksForThePageAnalyzer()
         Using f As New frmAbout()
             Dim link As Control = f.Controls.Find("linkPageAnalyzer", True)(0)

@@ -93,8 +93,8 @@ Public Partial Class TaskPaneMetaDescription
             'save the data & reload the window
             Try
                 Dim path As String = toolWindow.getRelativeDocumentPath()
-                ' Without a path nothing is saved, and any failure while saving is ignored without
-                ' reloading the pane.
+                ' Without a path nothing is saved. A failure while saving is shown, and the pane is
+                ' not reloaded.
                 If Not String.IsNullOrEmpty(path) Then
                     toolWindow.Data.MetaDescription(path) = form.SEODescription
 
@@ -102,7 +102,7 @@ Public Partial Class TaskPaneMetaDescription
                     toolWindow.LoadPageStats(True)
                 End If
             Catch ex As Exception
-                'do nothing
+                MsgBox(ex.Message)
             End Try
         End If
 

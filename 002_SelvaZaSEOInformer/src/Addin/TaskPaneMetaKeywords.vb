@@ -89,14 +89,14 @@ Public Class TaskPaneMetaKeywords
             Try
                 Dim sPageName As String = toolWindow.getRelativeDocumentPath()
 
-                ' Saves only when the page path is non-empty. A failed save leaves the old stats
-                ' showing.
+                ' Saves only when the page path is non-empty. A failed save is shown and leaves the
+                ' old stats showing.
                 If (Not String.IsNullOrEmpty(sPageName)) Then
                     toolWindow.Data.MetaKeywords(sPageName) = dlg.SEOMetaKeywords
                     toolWindow.LoadPageStats(True)
                 End If
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         End If
 
