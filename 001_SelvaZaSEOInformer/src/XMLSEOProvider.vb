@@ -222,8 +222,6 @@ Public Class XMLSEOProvider
                 Next
                 xmlwriter.WriteEndElement()
                 xmlwriter.Flush()
-            Catch ex As Exception
-                Throw
             Finally
                 If Not xmlwriter Is Nothing Then
                     xmlwriter.Close()

@@ -287,8 +287,6 @@ Public Class XMLSEOProvider
             Next
             writer.WriteEndElement()
             writer.Flush()
-        Catch ex As Exception
-            Throw
         Finally
             If writer IsNot Nothing Then writer.Close()
         End Try
