@@ -31,8 +31,8 @@ Public Class SEODesigner
         Dim w As New HtmlTextWriter(sb)
         Try
             Try
-                Dim size As New Label()
-                With size
+                Dim label As New Label()
+                With label
                     .Text = "&nbsp; SEO Informer&nbsp; "
                     .Font.Size = New FontUnit(FontSize.Smaller)
                     .Font.Name = "Arial"
@@ -43,7 +43,7 @@ Public Class SEODesigner
                     .BorderStyle = BorderStyle.Outset
                     .BorderWidth = Unit.Pixel(1)
                     .BackColor = System.Drawing.SystemColors.Control
-                    .Controls.Add(size)
+                    .Controls.Add(label)
                 End With
 
                 panel.RenderControl(w)

@@ -45,8 +45,8 @@ Public MustInherit Class SEOProvider
     Public MustOverride ReadOnly Property ApplicationName() As String
     Public MustOverride Function getSEOItem(ByVal URL As String) As SEOItem
     Public MustOverride Function getSEOItems() As List(Of SEOItem)
-    Public MustOverride Sub UpdateSEOItem(ByVal Item As SeoItem)
+    Public MustOverride Sub UpdateSEOItem(ByVal Item As SEOItem)
     Public MustOverride Sub DeleteSEOItem(ByVal url As String)
-    Public MustOverride Sub InsertSEOItem(ByVal Item As SeoItem)
+    Public MustOverride Sub InsertSEOItem(ByVal Item As SEOItem)
 
 End Class

@@ -126,9 +126,6 @@ Public Class XMLSEOProvider
 
                                 ' Every attribute, url included, is stored under its raw name.
                                 While xmlreader.MoveToNextAttribute
-                                    Dim k As String = xmlreader.Name
-                                    Dim v As String = xmlreader.Value
-
                                     item(xmlreader.Name) = xmlreader.Value
                                 End While
 
