@@ -419,9 +419,9 @@ Public Class Connect
         For Each item As ProjectItem In prj.ProjectItems
             ' Only items that have a Document of the ASPX kind are collected. Items of the second
             ' kind are searched recursively as containers.
-            If item.Kind = "{6BB5F8EE-4483-11D3-8BCF-00C04F8EC28C}" AndAlso item.Document IsNot Nothing AndAlso item.Document.Kind = Constants.documentKindASPX Then
+            If item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFile AndAlso item.Document IsNot Nothing AndAlso item.Document.Kind = Constants.documentKindASPX Then
                 documents.Add(item.Document)
-            ElseIf item.Kind = "{6BB5F8EF-4483-11D3-8BCF-00C04F8EC28C}" Then
+            ElseIf item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFolder Then
                 AddDocumentsForFolder(item, documents)
             End If
         Next
@@ -449,9 +449,9 @@ Public Class Connect
         Dim prj As Project = GetProject()
         Dim documents As List(Of String) = New List(Of String)
         For Each item As ProjectItem In prj.ProjectItems
-            If item.Kind = "{6BB5F8EE-4483-11D3-8BCF-00C04F8EC28C}" Then
+            If item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFile Then
                 AddIfWebPage(documents, item)
-            ElseIf item.Kind = "{6BB5F8EF-4483-11D3-8BCF-00C04F8EC28C}" Then
+            ElseIf item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFolder Then
                 AddFileNamesForFolder(item, documents)
             End If
         Next
@@ -460,9 +460,9 @@ Public Class Connect
 
     Private Sub AddFileNamesForFolder(ByVal folder As ProjectItem, ByVal filenames As List(Of String))
         For Each item As ProjectItem In folder.ProjectItems
-            If item.Kind = "{6BB5F8EF-4483-11D3-8BCF-00C04F8EC28C}" Then
+            If item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFolder Then
                 AddFileNamesForFolder(item, filenames)
-            ElseIf item.Kind = "{6BB5F8EE-4483-11D3-8BCF-00C04F8EC28C}" Then
+            ElseIf item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFile Then
                 AddIfWebPage(filenames, item)
             End If
         Next
@@ -490,8 +490,8 @@ Public Class Connect
         ' A file that is not open is opened. An open file is activated only if it appears among
         ' the project's ASPX documents, matched by full path without regard to case. Otherwise
         ' nothing happens.
-        If _applicationObject.ItemOperations.IsFileOpen(filename, "{FFFFFFFF-FFFF-FFFF-FFFF-FFFFFFFFFFFF}") = False Then
-            _applicationObject.ItemOperations.OpenFile(filename, "{FFFFFFFF-FFFF-FFFF-FFFF-FFFFFFFFFFFF}")
+        If _applicationObject.ItemOperations.IsFileOpen(filename, EnvDTE.Constants.vsViewKindAny) = False Then
+            _applicationObject.ItemOperations.OpenFile(filename, EnvDTE.Constants.vsViewKindAny)
         Else
             For Each d As Document In getOpenProjectDocuments()
                 If d.FullName.ToLower = filename.ToLower Then
@@ -604,9 +604,9 @@ Public Class Connect
         For Each item As ProjectItem In folder.ProjectItems
             ' Containers are searched at any depth. The same ASPX document filter applies as at
             ' the top level.
-            If item.Kind = "{6BB5F8EF-4483-11D3-8BCF-00C04F8EC28C}" Then
+            If item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFolder Then
                 AddDocumentsForFolder(item, documents)
-            ElseIf item.Kind = "{6BB5F8EE-4483-11D3-8BCF-00C04F8EC28C}" AndAlso item.Document IsNot Nothing AndAlso item.Document.Kind = Constants.documentKindASPX Then
+            ElseIf item.Kind = EnvDTE.Constants.vsProjectItemKindPhysicalFile AndAlso item.Document IsNot Nothing AndAlso item.Document.Kind = Constants.documentKindASPX Then
                 documents.Add(item.Document)
             End If
         Next

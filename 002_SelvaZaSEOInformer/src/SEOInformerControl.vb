@@ -463,8 +463,8 @@ Partial Public Class SEOInformerControl
 
     Private Function DocumentIsParseable(ByVal doc As Document) As Boolean
         ' Only these two document kinds are parsed. Any other kind, or Nothing, returns False.
-        If Not IsNothing(doc) AndAlso (doc.Kind = "{57312C73-6202-49E9-B1E1-40EA1A6DC1F6}" _
-            Or doc.Kind = "{C76D83F8-A489-11D0-8195-00A0C91BBEE3}") _
+        If Not IsNothing(doc) AndAlso (doc.Kind = Connect.Constants.documentKindASPX _
+            Or doc.Kind = Connect.Constants.documentKindHTML) _
             Then DocumentIsParseable = True
 
     End Function
@@ -594,13 +594,13 @@ Partial Public Class SEOInformerControl
     Private Sub _WindowEvents_WindowActivated(ByVal GotFocus As EnvDTE.Window, ByVal LostFocus As EnvDTE.Window) Handles _WindowEvents.WindowActivated
         ' Active Window/Document Changed.
 
-        If GotFocus.ObjectKind = "{00014279-4272-6961-6E4D-6973686C6572}" Then
+        If GotFocus.ObjectKind = Connect.Constants.SEOToolWinGuid Then
 
             ' Only the first activation of this window kind is remembered.
             If _myToolWin Is Nothing Then
                 _myToolWin = GotFocus
             End If
-        ElseIf GotFocus.ObjectKind = "{00034279-4272-6961-6E4D-6973686C6572}" Then
+        ElseIf GotFocus.ObjectKind = Connect.Constants.MetaManagerToolWinGuid Then
             Connect.RefreshMetaManagerToolWindow()
         Else
             ' Windows without a document leave the current page unchanged.

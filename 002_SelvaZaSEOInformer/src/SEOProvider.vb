@@ -267,7 +267,7 @@ Public Class XMLSEOProvider
         Dim writer As XmlWriter = Nothing
         Dim settings As New XmlWriterSettings()
         settings.Indent = True
-        settings.IndentChars = ChrW(9)
+        settings.IndentChars = vbTab
         settings.CloseOutput = True
 
         Try

@@ -9,7 +9,7 @@ Class Spider
     ''' </summary>
     Private Const SPIDER_ALWAYS_IGNORE As String = vbCrLf & vbTab _
                                                         & vbNewLine & vbCrLf _
-                                                        & Chr(8)
+                                                        & vbBack
     Private Const SPIDER_IGNORE_DUPLICATE As String = " "
 
     ''' <summary>

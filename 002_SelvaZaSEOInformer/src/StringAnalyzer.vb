@@ -10,7 +10,7 @@ Friend Class StringAnalyzer
     ''' NewLine act only through their single characters. The apostrophe and the double quote also
     ''' split words.
     ''' </summary>
-    Const WORD_DIVIDER_LIST As String = " ,/.!@#$%^&*()?><';:+-=_[]{}|" & ControlChars.Cr & ControlChars.Lf & ControlChars.Tab & ControlChars.CrLf & ControlChars.NewLine & ControlChars.Back & Chr(34)
+    Const WORD_DIVIDER_LIST As String = " ,/.!@#$%^&*()?><';:+-=_[]{}|" & ControlChars.Cr & ControlChars.Lf & ControlChars.Tab & ControlChars.CrLf & ControlChars.NewLine & ControlChars.Back & ControlChars.Quote
     ''' <summary>
     ''' The Keywords format and every search step below assume this separator is a single character.
     ''' </summary>
