@@ -48,7 +48,7 @@ Public Class BooleanSettingControl
     Private Sub comboValue_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles comboValue.SelectedIndexChanged
         If (_loading <> True) Then
 
-            Dim DefaultNode As System.Xml.XmlNode = Globals.SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
+            Dim node As System.Xml.XmlNode = Globals.SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
             Dim recomendationValue As String = String.Empty
 
             If (Me.comboValue.SelectedIndex > -1) Then
@@ -68,17 +68,17 @@ Public Class BooleanSettingControl
             End If
 
             Try
-                Dim NewAttribArticles As System.Xml.XmlAttribute
-                NewAttribArticles = DefaultNode.Attributes("value")
+                Dim attr As System.Xml.XmlAttribute
+                attr = node.Attributes("value")
 
                 ' A missing attribute is only created for a non-empty value. An existing attribute
                 ' is always overwritten, even with an empty value.
-                If IsNothing(NewAttribArticles) AndAlso Not String.IsNullOrEmpty(recomendationValue) Then
-                    NewAttribArticles = DefaultNode.OwnerDocument.CreateAttribute("value")
-                    NewAttribArticles.Value = recomendationValue
-                    DefaultNode.Attributes.Append(NewAttribArticles)
-                ElseIf NewAttribArticles IsNot Nothing Then
-                    NewAttribArticles.Value = recomendationValue
+                If IsNothing(attr) AndAlso Not String.IsNullOrEmpty(recomendationValue) Then
+                    attr = node.OwnerDocument.CreateAttribute("value")
+                    attr.Value = recomendationValue
+                    node.Attributes.Append(attr)
+                ElseIf attr IsNot Nothing Then
+                    attr.Value = recomendationValue
                 End If
 
                 RaiseEvent DataChanged(Me, Nothing)

@@ -61,7 +61,7 @@ Public Class frmSelectPageURL
         loadComboBox()
     End Sub
 
-    Private Sub frmAssignMetadata_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmSelectPageURL_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Activated fires whenever the form regains focus; the flag limits filling the list to the
         ' first time.
         If _activated = False Then

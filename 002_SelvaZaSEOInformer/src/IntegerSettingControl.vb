@@ -26,18 +26,18 @@ Public Class IntegerSettingControl
     ''' </summary>
     Private Sub numLowValue_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numLowValue.ValueChanged, numHighValue.ValueChanged
         If _loading = False Then
-            Dim arIdentifier As String
+            Dim attrname As String
             Dim node As Xml.XmlNode = SelvaZa.SEOInformer.Globals.SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
             Dim x As Integer = Convert.ToInt32(CType(sender, NumericUpDown).Value)
 
-            arIdentifier = "value"
-            If (sender Is numHighValue) Then arIdentifier = "highvalue"
+            attrname = "value"
+            If (sender Is numHighValue) Then attrname = "highvalue"
 
             Try
-                Dim attr As Xml.XmlAttribute = node.Attributes(arIdentifier)
+                Dim attr As Xml.XmlAttribute = node.Attributes(attrname)
                 ' An absent attribute is added only when the new value is above zero.
                 If IsNothing(attr) AndAlso x > 0 Then
-                    attr = node.OwnerDocument.CreateAttribute(arIdentifier)
+                    attr = node.OwnerDocument.CreateAttribute(attrname)
                     attr.Value = x.ToString
                     node.Attributes.Append(attr)
                 ElseIf Not IsNothing(attr) Then

@@ -271,23 +271,23 @@ Public Class MetaManagerControl
     End Sub
 
     Private Sub ReassignMetaData()
-        Dim oldURL As String = Nothing
+        Dim newURL As String = Nothing
         ' SelectedItem is Nothing when the list is empty.
         If Not IsNothing(SelectedItem) Then
             Using frm As New frmSelectPageURL()
                 frm.Init(_projectFiles, _seoitems, SelectedItem.URL, "Re-assign Metadata")
                 If frm.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
-                    oldURL = frm.SelectedURL
+                    newURL = frm.SelectedURL
                 End If
             End Using
 
-            If Not String.IsNullOrEmpty(oldURL) AndAlso oldURL <> SelectedItem.URL Then
+            If Not String.IsNullOrEmpty(newURL) AndAlso newURL <> SelectedItem.URL Then
                 ' Any record already at the chosen URL is deleted, then the item's own entry is
                 ' deleted under its current key. This happens before the URL is changed, so the
                 ' chosen page ends up with this item's metadata.
-                SeoData.DeleteSEOItem(oldURL)
+                SeoData.DeleteSEOItem(newURL)
                 SeoData.DeleteSEOItem(SelectedItem.URL)
-                SelectedItem.URL = oldURL
+                SelectedItem.URL = newURL
                 SeoData.InsertSEOItem(SelectedItem)
 
                 RefreshToolWindow()

@@ -230,8 +230,8 @@ Public Class SEOStats
         End Try
 
 
-        Dim myObj As HTMLDocument = HTMLDocument.Create(strHTML, False)
-        Dim oNodes As HTMLNodeCollection = myObj.Nodes
+        Dim oDocument As HTMLDocument = HTMLDocument.Create(strHTML, False)
+        Dim oNodes As HTMLNodeCollection = oDocument.Nodes
 
         If Not String.IsNullOrEmpty(alternateDomainName) Then
             alternateDomainName = alternateDomainName.ToLower.Replace("http://", "")

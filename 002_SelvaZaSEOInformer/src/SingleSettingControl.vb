@@ -38,7 +38,7 @@ Public Class SingleSettingControl
     ''' </summary>
     Private Sub numLowValue_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numLowValue.ValueChanged, numHighValue.ValueChanged
         If Not _loading Then
-            Dim seon As Xml.XmlNode = SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
+            Dim node As Xml.XmlNode = SEOInformerSettings.Recommendation(_seoElement.Expert, _seoElement.Engine, _seoElement.Key)
             ' The boxes show percentages and the settings hold fractions, so 2.5 is stored as 0.025.
             Dim curval As Decimal = CType(sender, NumericUpDown).Value / 100
             Dim attrname As String = "value"
@@ -47,13 +47,13 @@ Public Class SingleSettingControl
             End If
 
             Try
-                Dim attr As Xml.XmlAttribute = seon.Attributes(attrname)
+                Dim attr As Xml.XmlAttribute = node.Attributes(attrname)
                 ' A missing attribute is only created for a value above zero. An existing one is
                 ' updated even when set to zero.
                 If IsNothing(attr) AndAlso curval > 0 Then
-                    attr = seon.OwnerDocument.CreateAttribute(attrname)
+                    attr = node.OwnerDocument.CreateAttribute(attrname)
                     attr.Value = curval.ToString
-                    seon.Attributes.Append(attr)
+                    node.Attributes.Append(attr)
                 ElseIf Not IsNothing(attr) Then
                     attr.Value = curval.ToString
                 End If

@@ -60,9 +60,9 @@ Public Class TaskPaneHome
 
     End Sub
 
-    Private Sub displayTipOfDay(ByVal bHasKeywords As Boolean)
+    Private Sub displayTipOfDay(ByVal bNoKeywords As Boolean)
 
-        If (bHasKeywords) Then
+        If (bNoKeywords) Then
             msgctrlTips.Heading = "No Associated Keywords"
             msgctrlTips.Message = "Enter the primary and secondary keywords that you want to optimize this page for."
         Else

@@ -26,10 +26,10 @@ Public Class TaskPaneSummary
     Private Function GetStat(ByVal categories() As PagePropertyCategory) As SummaryStatus
         Dim current As SummaryStatus = SummaryStatus.green
         ' An empty category array leaves the status green.
-        For katCounter = 0 To categories.Length - 1
+        For categoryIndex = 0 To categories.Length - 1
             ' The worst status wins. Math.Max on the integer values only works while SummaryStatus
             ' runs from green up to red.
-            current = CType(Math.Max(CInt(toolWindow.PageStats.GetSummaryStatus(categories(katCounter))), CInt(current)), SummaryStatus)
+            current = CType(Math.Max(CInt(toolWindow.PageStats.GetSummaryStatus(categories(categoryIndex))), CInt(current)), SummaryStatus)
 
             ' Red is the worst status, so the remaining categories can't change the result.
             If current = SummaryStatus.red Then
@@ -105,10 +105,10 @@ Public Class TaskPaneSummary
             .AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
             .BackgroundColor = Color.White
             .Columns.Clear()
-            Dim imageColumn As New DataGridViewTextBoxColumn
-            imageColumn.DataPropertyName = "Message"
-            imageColumn.ReadOnly = True
-            .Columns.Add(imageColumn)
+            Dim messageColumn As New DataGridViewTextBoxColumn
+            messageColumn.DataPropertyName = "Message"
+            messageColumn.ReadOnly = True
+            .Columns.Add(messageColumn)
             .Visible = True
         End With
 

@@ -109,7 +109,7 @@ Public Class TaskPaneTitle
         objPageTitleDlg.Dispose()
     End Sub
 
-    Private Sub linkMetaManager_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLearnMore.LinkClicked
+    Private Sub lnkLearnMore_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLearnMore.LinkClicked
         toolWindow.Connect.BrowseURL(GetHelpPage("learn_more", "install_seo_control"))
     End Sub
 

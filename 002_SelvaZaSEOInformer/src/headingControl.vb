@@ -1,7 +1,7 @@
 Public Class headingControl
     Public Event ViewChanged(ByVal expanded As Boolean)
 
-    Private Sub btnSection_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExpand.Click
+    Private Sub btnExpand_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExpand.Click
         ' Toggling through the property keeps the button image and the ViewChanged event in step.
         ViewExpanded = Not (_currentViewExpanded)
     End Sub
@@ -48,7 +48,7 @@ Public Class headingControl
         End Set
     End Property
 
-    Private Sub SectionHeading_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub headingControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Handlers attached before Load receive ViewChanged(True) once here.
         ViewExpanded = True
     End Sub

@@ -69,7 +69,7 @@ Public Class helpTip
     ''' The Draw event is raised only when OwnerDraw is True. The layout below is based on e.Bounds,
     ''' whose size comes from the Popup handler.
     ''' </summary>
-    Private Sub myTip_Draw(ByVal sender As Object, ByVal e As DrawToolTipEventArgs) Handles Me.Draw
+    Private Sub helpTip_Draw(ByVal sender As Object, ByVal e As DrawToolTipEventArgs) Handles Me.Draw
         Dim rect As SizeF
 
         Dim titleBarHeight As Integer = 20
@@ -137,7 +137,7 @@ Public Class helpTip
         End With
     End Sub
 
-    Private Sub myTip_Popup(ByVal sender As Object, ByVal e As System.Windows.Forms.PopupEventArgs) Handles Me.Popup
+    Private Sub helpTip_Popup(ByVal sender As Object, ByVal e As System.Windows.Forms.PopupEventArgs) Handles Me.Popup
         ' Every popup uses the fixed width and height, whatever the text length. Longer text is
         ' clipped in Draw.
         e.ToolTipSize = New Drawing.Size(Me.ToolTipWidth, Me.ToolTipHeight)

@@ -113,7 +113,7 @@ Public Class keywordResearchControl
         End Try
     End Sub
 
-    Private Sub btnPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
+    Private Sub btnBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBack.Click
         Try
             Me.WebBrowser1.GoBack()
         Catch ex As Exception
@@ -121,7 +121,7 @@ Public Class keywordResearchControl
         End Try
     End Sub
 
-    Private Sub btnNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForward.Click
+    Private Sub btnForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForward.Click
         Try
             Me.WebBrowser1.GoForward()
         Catch ex As Exception
