@@ -33,8 +33,8 @@ Public Class Globals
             'in Visual Studio don't open a browser inside the IDE 
             'otherwise it interferes with the addin since the script 
             'debugger gets bound to Visual Studio
-            psi.UseShellExecute = True
-            psi.FileName = URL
+            .UseShellExecute = True
+            .FileName = URL
         End With
         System.Diagnostics.Process.Start(psi)
     End Sub

@@ -60,7 +60,6 @@ Public Class MetaManagerControl
         ' In Fill mode the width comes from FillWeight, so the small weight is what keeps the icon
         ' column narrow.
         icol.FillWeight = 0.1
-        Dim dg As DataGrid
         ' A 1x1 white bitmap is the default cell image, so rows without an alert look blank
         ' instead of showing the grid's missing-image glyph.
         Dim img As New Bitmap(1, 1)
@@ -69,8 +68,6 @@ Public Class MetaManagerControl
         End Using
         icol.Image = img
         icol.Frozen = True
-
-        dg = New DataGrid
 
         Dim col As DataGridViewTextBoxColumn
 
@@ -316,10 +313,9 @@ Public Class MetaManagerControl
     End Function
 
     Private Sub LoadHTMLCallback(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim d As New EventHandler(AddressOf ImportData)
         ' Invoke runs ImportData on the control's UI thread, because it touches text boxes and
         ' message boxes.
-        Me.Invoke(d)
+        Me.Invoke(New EventHandler(AddressOf ImportData))
     End Sub
 
     Private Sub ImportData(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -21,8 +21,7 @@ Public Class OptionsPage
     Private _datachanged As Boolean
 
     Public Sub GetProperties(ByRef PropertiesObject As Object) Implements EnvDTE.IDTToolsOptionsPage.GetProperties
-        Dim x As PropertiesInterface = Globals.SEOInformerSettings()
-        PropertiesObject = x
+        PropertiesObject = Globals.SEOInformerSettings()
     End Sub
 
     Public Sub OnAfterCreated(ByVal DTEObject As EnvDTE.DTE) Implements EnvDTE.IDTToolsOptionsPage.OnAfterCreated

@@ -112,10 +112,7 @@ Public Class SEOData
 
 #Region "CRUD"
     Public Function GetSEOItem(ByVal url As String) As SEOItem
-
-        Dim s As SEOItem = Provider.getSEOItem(url)
-
-        Return s
+        Return Provider.getSEOItem(url)
     End Function
 
     Public Function GetSEOItems() As System.Collections.Generic.List(Of SEOItem)

@@ -623,9 +623,7 @@ Partial Public Class SEOInformerControl
 
             Select Case enMatchType
                 Case KeywordMatchType.matchAny
-                    PageStats.ConvertToKeywordArray(keyword)
-                    Dim words As List(Of String) = PageStats.ConvertToKeywordArray(keyword)
-                    keywords = words
+                    keywords = PageStats.ConvertToKeywordArray(keyword)
 
                 Case KeywordMatchType.fullMatchOnly
                     keywords.Add(keyword)

@@ -190,8 +190,6 @@ Public Class XMLSEOProvider
 
                                 ' add all of the other attributes of the page to the SEO Item
                                 While reader.MoveToNextAttribute
-                                    Dim key As String = reader.Name
-                                    Dim value As String = reader.Value
                                     Item.Attribute(reader.Name) = reader.Value
 
                                 End While

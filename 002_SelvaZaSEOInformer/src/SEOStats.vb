@@ -1,18 +1,6 @@
 Imports Microsoft.VisualBasic
 Imports Microsoft.VisualBasic.Strings
-Imports System.IO
-Imports System.Web
 Imports System.Collections.Generic
-Imports System.Web.Mail
-Imports System.Math
-Imports sw = System.Web
-Imports System.Security.Cryptography
-Imports System.Convert
-Imports System.Web.UI
-Imports System.Web.UI.Control
-Imports System.Web.UI.HtmlControls
-
-Imports VsWebSite
 
 ''' <summary>
 ''' Collects the search-engine factors of one page. LoadHTML fills the fields, and most problems
@@ -445,7 +433,7 @@ Public Class SEOStats
                     End If
 
                     ' The last argument records whether the title's direct parent is HEAD.
-                    m_oTitle = New Title(strTagText, oNode.HTML, oNode.ToString, IIf(oNode.Parent IsNot Nothing AndAlso oNode.Parent.Name.ToUpper = "HEAD", True, False))
+                    m_oTitle = New Title(strTagText, oNode.HTML, oNode.ToString, oNode.Parent IsNot Nothing AndAlso oNode.Parent.Name.ToUpper = "HEAD")
                 End If
             Case "FONT"
                 handleFontTag(oNode)

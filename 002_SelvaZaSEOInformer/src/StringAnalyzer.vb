@@ -379,7 +379,6 @@ Friend Class StringAnalyzer
     ''' <param name="strKeywordPhrase"></param>
     Public Shared Function GetWordPosByWC(ByVal strSourceString As String, ByVal strKeywordPhrase As String) As Integer
         Dim iCharPosition As Integer = 0
-        Dim iPhrasePosition As Integer
         Dim strTempString As String = String.Empty
         Dim iPhraseCount As Integer = 0
 
@@ -408,7 +407,6 @@ Friend Class StringAnalyzer
     Public Shared Function TextToParseObj(ByVal strStringToParse As String) As WordAnalysis
         Dim strTemp As String = String.Empty
         Dim oAnalysis As New WordAnalysis
-        Dim iCount As Integer
         Dim iPos As Integer = 0
 
         ' Null or empty input returns Nothing, so callers that read .Keywords or .WordCollection

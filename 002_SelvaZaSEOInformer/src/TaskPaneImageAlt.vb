@@ -47,7 +47,6 @@ Public Class TaskPaneImageAlt
 
         Dim oBindingSource As New BindingSource()
         Dim intCounter As Integer
-        Dim intImages As Integer
 
         '****1. Get Image AltTexts From ToolWindow PageStats object (List of strings) 
         Dim colImageTexts As List(Of String) = Nothing
@@ -81,7 +80,6 @@ Public Class TaskPaneImageAlt
                 'And now finally we bind the datagridview data to our datatable populated with the images & alternate text
                 oBindingSource.DataSource = dtImageAlts
 
-                intImages = colImageTexts.Count
                 dgvImageAlts.DataSource = oBindingSource
                 '****4. Sort the data on the first column in the datagridview to organize the struture
                 dgvImageAlts.Sort(dgvImageAlts.Columns(0), System.ComponentModel.ListSortDirection.Ascending)

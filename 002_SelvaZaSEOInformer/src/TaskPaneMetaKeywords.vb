@@ -36,11 +36,11 @@ Public Class TaskPaneMetaKeywords
 
     Protected Overrides Sub SetupPanelView()    'use this to decide which panels will be visible based on the information
         ' A null or empty value counts as no keywords, but whitespace alone counts as some.
-        Dim bHasMetaKeywords As Boolean = If(String.IsNullOrEmpty(toolWindow.PageStats.PageMetaKeywords), False, True)
+        Dim bHasMetaKeywords As Boolean = Not String.IsNullOrEmpty(toolWindow.PageStats.PageMetaKeywords)
 
         Dim bHaveSeoControl As Boolean = toolWindow.PageStats.HaveSeoControl
 
-        msgctrlNoSeoControl.Visible = If(bHaveSeoControl OrElse bHasMetaKeywords, False, True)
+        msgctrlNoSeoControl.Visible = Not (bHaveSeoControl OrElse bHasMetaKeywords)
 
         rtxtMetaKeywords.Visible = bHasMetaKeywords Or bHaveSeoControl
         gboxContents.Visible = bHasMetaKeywords Or bHaveSeoControl
@@ -48,12 +48,12 @@ Public Class TaskPaneMetaKeywords
         gboxAnalysis.Visible = bHasMetaKeywords
 
         lnkEditKeywords.Visible = bHaveSeoControl
-        msgctrlAlert.Visible = If(bHasMetaKeywords, False, True)
+        msgctrlAlert.Visible = Not bHasMetaKeywords
 
         ' Shown only when keywords exist but there is no SEO control. With neither,
         ' msgctrlNoSeoControl shows instead, so the two notices never appear together.
-        lblNoSeoControl.Visible = If(bHaveSeoControl OrElse Not bHasMetaKeywords, False, True)
-        lnkLearnMore.Visible = If(bHaveSeoControl OrElse Not bHasMetaKeywords, False, True)
+        lblNoSeoControl.Visible = Not (bHaveSeoControl OrElse Not bHasMetaKeywords)
+        lnkLearnMore.Visible = Not (bHaveSeoControl OrElse Not bHasMetaKeywords)
 
         ' This reads the alert's visibility, so it must stay after that is set above.
         lblAlertSpacer.Visible = msgctrlAlert.Visible

@@ -20,10 +20,9 @@ Public Class TaskPanePageIssues
     Protected Overrides Function GetElements() As String()
         ' Entry i matches row i of tblStats, so keep all twelve in row order; empty strings mark
         ' the header and section-title rows 0, 1, 7 and 10.
-        Dim p() As String = {String.Empty, String.Empty, "has_controls", "css_in_separate_file", "has_frames", _
+        Return New String() {String.Empty, String.Empty, "has_controls", "css_in_separate_file", "has_frames", _
                              "internal_javascript", "internal_vbscript", String.Empty, "keyword_repeats", "tiny_text", _
                              String.Empty, "keyword_contains_stop_words"}
-        Return p
     End Function
 
 

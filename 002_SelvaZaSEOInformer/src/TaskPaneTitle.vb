@@ -1,4 +1,3 @@
-Imports SelvaZa.SEOInformer.Util
 Imports SelvaZa.SEOInformer.webManager
 
 Public Class TaskPaneTitle

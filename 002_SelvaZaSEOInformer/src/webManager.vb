@@ -10,7 +10,7 @@ Public Class webManager
     ''' </summary>
     Private Shared Function GetAppRequest(ByVal appRequest As String, ByVal queryString As String) As String
         Dim requestFormat As String = "{0}?appRequest={1}&product={2}&edition={3}&version={4}&{5}"
-        Dim url As String = String.Format(requestFormat, "http://www.keyword-stats.example", appRequest, Globals.Product(), "asp_net", Globals.Version(), queryString)
+        Dim url As String = String.Format(requestFormat, "http://www.keyword-stats.example", appRequest, Globals.Product(), Globals.EDITION, Globals.Version(), queryString)
         Return url
     End Function
 
