@@ -2,7 +2,7 @@ Imports System.Configuration
 Imports System.Configuration.Provider
 Imports System.Windows.Forms
 
-''' <summary>W3 to W5: SEOData over SEO.config, the provider section, and the designer.</summary>
+''' <summary>SEOData over SEO.config, the provider section, and the designer.</summary>
 Public Class DataTests
     Implements IDisposable
 

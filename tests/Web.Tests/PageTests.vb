@@ -1,4 +1,4 @@
-''' <summary>W1 and W2: the tags that ASP.NET renders from SEO.config, through the control and the module.</summary>
+''' <summary>The tags that ASP.NET renders from SEO.config, through the control and the module.</summary>
 Public Class PageTests
 
     Private Const Config As String = "<pages><page url=""~/Control.aspx"" page-title=""Oak benches"" meta-description=""Benches of oak."" meta-keywords=""oak,bench"" optimization-keywords=""secret word"" robots=""noindex"" />" &
