@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports System.Diagnostics
 Imports VisualStudio
 
-''' <summary>Jobs A1 to A10 through Connect as the Visual Studio stand-in starts it.</summary>
+''' <summary>The add-in's jobs through Connect as the Visual Studio stand-in starts it.</summary>
 Public Class IdeTests
 
     Private Shared Sub OpenSeoInformer(ByVal ide As IdeSession)
@@ -11,7 +11,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A1_ToolsCommandNeedsAWebProject()
+    Public Sub ToolsCommandNeedsAWebProject()
         Using ide As New IdeSession()
             OpenSeoInformer(ide)
             Assert.True(ide.ToolWindow(Of SEOInformerControl)().Parent.Visible)
@@ -26,7 +26,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A2_A3_A5_ActivePageIsAnalysedForItsKeywordsAndEditsShowOnTheNextAnalysis()
+    Public Sub ActivePageIsAnalysedForItsKeywordsAndEditsShowOnTheNextAnalysis()
         Using ide As New IdeSession()
             OpenSeoInformer(ide)
             Dim control As SEOInformerControl = ide.ToolWindow(Of SEOInformerControl)()
@@ -56,7 +56,7 @@ Public Class IdeTests
             control.SelectToolStripItem(3)
             Assert.Equal("Page Title", control.PanelHeading1.Heading)
 
-            ' A3: a secondary keyword goes last into SEO.config and the keyword box.
+            ' A secondary keyword goes last into SEO.config and the keyword box.
             control.AddPageWord("garden bench ", False)
             Assert.Contains("optimization-keywords=""garden furniture,oak bench,garden bench""", File.ReadAllText(ide.Page("SEO.config")))
             Assert.Equal(New Object() {"garden furniture", "oak bench", "garden bench"}, control.ToolStripComboPagewords.Items.Cast(Of Object)())
@@ -65,19 +65,19 @@ Public Class IdeTests
             control.LoadPageStats(False)
             Assert.Equal(1, control.PageStats("title_keyword_frequency").Value)
 
-            ' A5: the configured domain is kept in the project's globals and stands for the page's host.
+            ' The configured domain is kept in the project's globals and stands for the page's host.
             control.ProjectDomainName = "www.example.com"
             Assert.Equal("www.example.com", control.ProjectDomainName)
             control.LoadPageStats(True)
             Assert.Equal("www.example.com/Default.aspx", ide.Analysed().PageStats.PageURL)
 
-            ' A5: a title saved to SEO.config is rendered by SeoControl and shows on the next analysis.
+            ' A title saved to SEO.config is rendered by SeoControl and shows on the next analysis.
             control.Data.Title("~/Default.aspx") = "Handmade oak benches"
             control.LoadPageStats(True)
             ide.Analysed()
             Assert.Equal("Handmade oak benches", control.PageStats.PageTitle)
 
-            ' A5: a title or description that can't be written to SEO.config is reported.
+            ' A title or description that can't be written to SEO.config is reported.
             File.Delete(ide.Page("SEO.config"))
             Directory.CreateDirectory(ide.Page("SEO.config"))
             Dim messages As New List(Of String)
@@ -97,7 +97,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A4_DensityAnalysisAddsAPhraseAsKeyword()
+    Public Sub DensityAnalysisAddsAPhraseAsKeyword()
         Using ide As New IdeSession()
             ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
             OpenSeoInformer(ide)
@@ -116,7 +116,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A6_ActivatedPageIsAnalysedSavingReloadsAndClosingTheSolutionClosesTheWindows()
+    Public Sub ActivatedPageIsAnalysedSavingReloadsAndClosingTheSolutionClosesTheWindows()
         Using ide As New IdeSession()
             ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
             OpenSeoInformer(ide)
@@ -149,7 +149,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A7_AboutLinkAnalysesARemotePage()
+    Public Sub AboutLinkAnalysesARemotePage()
         Using ide As New IdeSession()
             OpenSeoInformer(ide)
             Dim control As SEOInformerControl = ide.ToolWindow(Of SEOInformerControl)()
@@ -174,7 +174,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A8_MetadataManagerEditsEveryPagesEntry()
+    Public Sub MetadataManagerEditsEveryPagesEntry()
         Using ide As New IdeSession()
             File.WriteAllText(ide.Page("SEO.config"), File.ReadAllText(ide.Page("SEO.config")).Replace("</pages>", "<page url=""~/Gone.aspx"" page-title=""Gone"" /></pages>"))
             OpenSeoInformer(ide)
@@ -197,7 +197,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A9_ResearchKeywordsListsTheProviders()
+    Public Sub ResearchKeywordsListsTheProviders()
         Using ide As New IdeSession()
             OpenSeoInformer(ide)
             ide.ToolWindow(Of SEOInformerControl)().mnuResearchKeywords.PerformClick()
@@ -210,7 +210,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A10_OptionsPageShowsEveryRecommendationLockedWhileNotActivated()
+    Public Sub OptionsPageShowsEveryRecommendationLockedWhileNotActivated()
         Using ide As New IdeSession()
             Dim categories As Integer = 0
             Dim italics As Integer = 0
@@ -233,7 +233,7 @@ Public Class IdeTests
     End Sub
 
     <Fact>
-    Public Sub A11_ActivationIsRefusedAndTheLinksGoThroughNav()
+    Public Sub ActivationIsRefusedAndTheLinksGoThroughNav()
         Dim port As Integer
         Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         listener.Start()
