@@ -52,8 +52,8 @@ Public Class TaskPaneMetaKeywords
 
         ' Shown only when keywords exist but there is no SEO control. With neither,
         ' msgctrlNoSeoControl shows instead, so the two notices never appear together.
-        lblNoSeoControl.Visible = Not (bHaveSeoControl OrElse Not bHasMetaKeywords)
-        lnkLearnMore.Visible = Not (bHaveSeoControl OrElse Not bHasMetaKeywords)
+        lblNoSeoControl.Visible = bHasMetaKeywords AndAlso Not bHaveSeoControl
+        lnkLearnMore.Visible = bHasMetaKeywords AndAlso Not bHaveSeoControl
 
         ' This reads the alert's visibility, so it must stay after that is set above.
         lblAlertSpacer.Visible = msgctrlAlert.Visible
