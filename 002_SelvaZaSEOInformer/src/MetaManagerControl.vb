@@ -134,6 +134,8 @@ Public Class MetaManagerControl
         End If
 
         _seoitems.Sort(AddressOf CompareItems)
+        ' Mono's CurrencyManager keeps the old position on a shorter list; .NET moves it into range.
+        BindingSource.DataSource = Nothing
         BindingSource.DataSource = _seoitems
         DataGridViewMetaTags.DataSource = BindingSource
 
@@ -282,10 +284,11 @@ Public Class MetaManagerControl
                 ' Any record already at the chosen URL is deleted, then the item's own entry is
                 ' deleted under its current key. This happens before the URL is changed, so the
                 ' chosen page ends up with this item's metadata.
+                Dim item As SEOItem = SelectedItem()
                 SeoData.DeleteSEOItem(newURL)
-                SeoData.DeleteSEOItem(SelectedItem.URL)
-                SelectedItem.URL = newURL
-                SeoData.InsertSEOItem(SelectedItem)
+                SeoData.DeleteSEOItem(item.URL)
+                item.URL = newURL
+                SeoData.InsertSEOItem(item)
 
                 RefreshToolWindow()
             End If

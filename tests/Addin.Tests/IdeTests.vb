@@ -176,12 +176,12 @@ Public Class IdeTests
     <Fact>
     Public Sub MetadataManagerEditsEveryPagesEntry()
         Using ide As New IdeSession()
-            File.WriteAllText(ide.Page("SEO.config"), File.ReadAllText(ide.Page("SEO.config")).Replace("</pages>", "<page url=""~/Gone.aspx"" page-title=""Gone"" /></pages>"))
+            File.WriteAllText(ide.Page("SEO.config"), File.ReadAllText(ide.Page("SEO.config")).Replace("</pages>", "<page url=""~/Gone.aspx"" page-title=""Gone"" /><page url=""~/Lost.aspx"" page-title=""Lost"" /></pages>"))
             OpenSeoInformer(ide)
             ide.ToolWindow(Of SEOInformerControl)().ShowMetaManager()
             Dim manager As MetaManagerControl = ide.ToolWindow(Of MetaManagerControl)()
             Dim grid As DataGridView = IdeSession.Find(Of DataGridView)(manager)
-            Assert.Equal(New String() {"~/About.aspx", "~/Default.aspx", "~/Gone.aspx"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
+            Assert.Equal(New String() {"~/About.aspx", "~/Default.aspx", "~/Gone.aspx", "~/Lost.aspx"}, grid.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells(1).Value)))
 
             manager.btnRight.PerformClick()
             Assert.Equal("~/Default.aspx", manager.txtUrl.Text)
@@ -193,6 +193,25 @@ Public Class IdeTests
 
             manager.mnuLoadStats.PerformClick()
             Assert.Equal("Benches and tables", ide.Analysed().PageStats.PageTitle)
+
+            ' Re-assigning moves the missing page's metadata onto the chosen page.
+            manager.btnRight.PerformClick()
+            IdeSession.Answer(Sub(f)
+                                  Dim picker As frmSelectPageURL = CType(f, frmSelectPageURL)
+                                  ' The list fills on activation, which a bare Xvfb does not raise; the filter's toggle fills it too.
+                                  picker.chkShowOnlyUnassignedPages.Checked = True
+                                  picker.chkShowOnlyUnassignedPages.Checked = False
+                                  picker.comboURL.SelectedItem = "~/About.aspx"
+                                  picker.btnOK.PerformClick()
+                              End Sub, Sub() manager.btnReassignMetadata.PerformClick())
+            Dim config As String = File.ReadAllText(ide.Page("SEO.config"))
+            Assert.Contains("<page url=""~/About.aspx"" page-title=""Gone""", config)
+            Assert.DoesNotContain("~/Gone.aspx", config)
+            ' Clearing the last row, a missing page, drops its entry.
+            grid.CurrentCell = grid.Rows(grid.Rows.Count - 1).Cells(1)
+            Assert.Equal("~/Lost.aspx", manager.txtUrl.Text)
+            manager.btnDelete.PerformClick()
+            Assert.DoesNotContain("~/Lost.aspx", File.ReadAllText(ide.Page("SEO.config")))
         End Using
     End Sub
 
