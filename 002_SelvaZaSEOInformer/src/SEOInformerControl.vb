@@ -208,7 +208,7 @@ Partial Public Class SEOInformerControl
     Friend Sub SelectPreviousButton()
         If Not IsNothing(_previousButton) _
             Then SelectToolStripItem(_previousButton) _
-        Else : SelectToolStripItem(ToolStripBtnHome)
+        Else SelectToolStripItem(ToolStripBtnHome)
 
     End Sub
 
@@ -294,7 +294,7 @@ Partial Public Class SEOInformerControl
         Else
             If Not IsNothing(Me.CurrentPanel) Then _
             PanelHeading1.Heading = Me.CurrentPanel.Title _
-            Else : PanelHeading1.Heading = String.Empty
+            Else PanelHeading1.Heading = String.Empty
 
         End If
     End Sub

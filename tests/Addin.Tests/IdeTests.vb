@@ -76,6 +76,8 @@ Public Class IdeTests
             control.LoadPageStats(True)
             ide.Analysed()
             Assert.Equal("Handmade oak benches", control.PageStats.PageTitle)
+            ' After an analysis the heading is the current pane's title again.
+            Assert.Equal("Page Title", control.PanelHeading1.Heading)
 
             ' A title or description that can't be written to SEO.config is reported.
             File.Delete(ide.Page("SEO.config"))
@@ -102,6 +104,7 @@ Public Class IdeTests
             ide.Host.Ide.ItemOperations.OpenFile(ide.Page("Default.aspx"))
             OpenSeoInformer(ide)
             Dim control As SEOInformerControl = ide.Analysed()
+            control.SelectToolStripItem(3)
             control.mnuDensityAnalysis.PerformClick()
             Dim pane As TaskPaneDensityAnalysis = IdeSession.Find(Of TaskPaneDensityAnalysis)(control)
             pane.comboMinDensity.Text = "5"
@@ -112,6 +115,9 @@ Public Class IdeTests
             pane.dgvResults.Rows(words.IndexOf("garden")).Selected = True
             pane.mnuPrimaryKeyword.PerformClick()
             Assert.Equal("garden", control.ToolStripComboPagewords.Items(0))
+            ' Closing the density pane shows again the pane selected before it.
+            control.PanelHeading1.btnNext.PerformClick()
+            Assert.Equal("Page Title", control.PanelHeading1.Heading)
         End Using
     End Sub
 
