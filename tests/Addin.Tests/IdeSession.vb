@@ -70,8 +70,8 @@ Public Class IdeSession
     ''' <summary>Waits for the SEO Informer window to finish analysing its page.</summary>
     Public Function Analysed() As SEOInformerControl
         Dim control As SEOInformerControl = ToolWindow(Of SEOInformerControl)()
-        WaitFor(Function() control.PageStats IsNot Nothing AndAlso Not control.PageStats.IsLoading)
-        Application.DoEvents()
+        ' The load ends on another thread before the panes are filled; the heading leaves "[Loading]" once they are.
+        WaitFor(Function() control.PageStats IsNot Nothing AndAlso Not control.PageStats.IsLoading AndAlso control.PanelHeading1.Heading <> "[Loading]")
         Return control
     End Function
 
